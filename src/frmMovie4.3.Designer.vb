@@ -1,0 +1,60 @@
+Partial Class frmMovie4
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents tsbPause4 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbStop4 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator13 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsbFFAll As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbBeAll As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbAfAll As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbREWAll As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator14 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsbPlayAll As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbPauseAll As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbStopAll As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbSetting As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator15 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents tslPosition1 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents tssLabel2 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents ToolStripLabel2 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents tslLength2 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripLabel3 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents tslLength3 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripLabel4 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents tslLength4 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents HScrollBar1 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar2 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar3 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar4 As System.Windows.Forms.HScrollBar
+    Friend WithEvents PictureBox0 As System.Windows.Forms.PictureBox
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ヘルプHToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 開くOToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 終了QToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tslName1 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents tslName2 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents tslName3 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents tslName4 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents バージョン情報VToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ストロボ写真作成SToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents 左上ウィンドウで開くToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 右上ウィンドウで開くToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 左下ウィンドウで開くToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 右下ウィンドウで開くToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 全てのウィンドウでToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents hsbVolume As System.Windows.Forms.HScrollBar
+    Friend WithEvents tsbRepetition1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbRepetition2 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbRepetition3 As System.Windows.Forms.ToolStripButton
+
+End Class
