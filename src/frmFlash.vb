@@ -568,7 +568,7 @@ Public Class frmFlash
             l_pntScreenPoint = Me.PointToScreen(l_pntClientPoint)
             g.CopyFromScreen(l_pntScreenPoint.X, l_pntScreenPoint.Y + l_lngViewTop, 0, 0, PictureBox1.Size, CopyPixelOperation.SourceCopy)
             My.Computer.Clipboard.SetImage(bmp)
-            bmp.Save(My.Application.Info.DirectoryPath + "\tmp.bmp", System.Drawing.Imaging.ImageFormat.Bmp)
+            bmp.Save(Path.Combine(My.Application.Info.DirectoryPath, "tmp.bmp"), System.Drawing.Imaging.ImageFormat.Bmp)
 
             PictureBox2.Image = bmp
 
@@ -653,7 +653,7 @@ Public Class frmFlash
     ''' Writes the same tmp.bmp path as ToolStripButton1_Click, overwriting it.
     ''' </summary>
     Private Sub tsbCaptureSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbCaptureSave.Click
-        oldBmp.Save(My.Application.Info.DirectoryPath + "\tmp.bmp", System.Drawing.Imaging.ImageFormat.Bmp)
+        oldBmp.Save(Path.Combine(My.Application.Info.DirectoryPath, "tmp.bmp"), System.Drawing.Imaging.ImageFormat.Bmp)
     End Sub
 
     Private Sub frmFlash_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Resize

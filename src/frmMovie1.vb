@@ -443,11 +443,11 @@ Public Class frmMovie1
     End Function
 
     Private Sub 開くOToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 開くOToolStripMenuItem.Click
-
+        tsbFileOpen1.PerformClick()
     End Sub
 
     Private Sub tsbSetting_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbSetting.Click
-
+        frmSetting.ShowDialog()
     End Sub
 
     ''' <summary>

@@ -1436,7 +1436,7 @@ Public Class frmMovie2
     End Sub
 
     Private Sub ストロボ写真作成SToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ストロボ写真作成SToolStripMenuItem.Click
-
+        frmFlash.Show()
     End Sub
 
     Private Sub frmMovie2_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize

@@ -155,7 +155,7 @@ Partial Public Class frmMovie4
     ''' Plays the first dropped file either in the pane picked from l_lngX and l_lngY, or in all
     ''' four panes when sender.tag is 5.
     ''' </summary>
-    Private Sub frmMovie4_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub frmMovie4_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles MyBase.DragDrop
         Dim dropped_files As String() = DirectCast(e.Data.GetData(DataFormats.FileDrop), String())
         Dim videomoes As String = New [String]("")
         Dim videonum As String
@@ -362,7 +362,7 @@ Partial Public Class frmMovie4
             MessageBox.Show("tsbFileOpen" & vbCrLf & ex.Message)
         End Try
     End Sub
-    Private Sub frmMovie4_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub frmMovie4_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles MyBase.DragEnter
         If e.Data.GetDataPresent(DataFormats.FileDrop) Then
             Dim dropped_files As String() = DirectCast(e.Data.GetData(DataFormats.FileDrop), String())
             For Each file As String In dropped_files
@@ -378,7 +378,7 @@ Partial Public Class frmMovie4
     ''' <summary>
     ''' Settings are written before playback is stopped and the aliases are closed.
     ''' </summary>
-    Private Sub frmForm1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub frmForm1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
 
         My.Settings.lngfrmTop = Me.Top
         My.Settings.lngfrmLeft = Me.Left
@@ -398,7 +398,7 @@ Partial Public Class frmMovie4
     ''' <summary>
     ''' Init runs first so Tags and icons exist before the combo box and saved settings are applied.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             Init()
 

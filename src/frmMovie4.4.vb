@@ -490,19 +490,19 @@ Partial Public Class frmMovie4
     ''' <summary>
     ''' マウスイベント用。マウス座標を保存
     ''' </summary>
-    Private Sub frmMovie4_MouseMove(sender As System.Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub frmMovie4_MouseMove(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
         l_lngX = e.X
         l_lngY = e.Y
     End Sub
 
-    Private Sub frmMain_Move(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmMain_Move(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Move
         ' Keeps the screen position of the stored client point current as the form moves.
         l_pntScreenPoint = Me.PointToScreen(l_pntClientPoint)
     End Sub
 #End Region
 
     Private Sub ストロボ写真作成SToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ストロボ写真作成SToolStripMenuItem.Click
-
+        frmFlash.Show()
     End Sub
 
     Private Sub 左上ウィンドウで開くToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles 左上ウィンドウで開くToolStripMenuItem.Click
@@ -578,7 +578,7 @@ Partial Public Class frmMovie4
         End If
     End Sub
 
-    Private Sub frmMovie4_Resize(sender As System.Object, e As System.EventArgs)
+    Private Sub frmMovie4_Resize(sender As System.Object, e As System.EventArgs) Handles Me.Resize
         Try
             ' Index 0 is skipped, and only the item with code "99" reacts to resizing.
             If tscBox5.SelectedIndex > 0 Then
