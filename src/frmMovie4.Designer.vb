@@ -207,7 +207,6 @@ Partial Class frmMovie4
         '
         'ストロボ写真作成SToolStripMenuItem
         '
-        Me.ストロボ写真作成SToolStripMenuItem.Enabled = False
         Me.ストロボ写真作成SToolStripMenuItem.Name = "ストロボ写真作成SToolStripMenuItem"
         Me.ストロボ写真作成SToolStripMenuItem.Size = New System.Drawing.Size(190, 22)
         Me.ストロボ写真作成SToolStripMenuItem.Text = "ストロボ写真作成(&S)"
@@ -918,7 +917,6 @@ Partial Class frmMovie4
         'tsbSetting
         '
         Me.tsbSetting.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.tsbSetting.Enabled = False
         Me.tsbSetting.Image = CType(resources.GetObject("tsbSetting.Image"), System.Drawing.Image)
         Me.tsbSetting.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.tsbSetting.Name = "tsbSetting"

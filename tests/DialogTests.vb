@@ -16,6 +16,7 @@ Public Class DialogTests
                 frm.Seek2 = 1000
                 OpenWith(frm.OpenFileDialog1, frm.tsbFileOpen2, WriteWav(5000))
                 Dim shown As String = ""
+                Assert.True(frm.tsbSetting.Enabled)
                 WithDialogs(Sub() frm.tsbSetting.PerformClick(),
                             Sub(dlg)
                                 Dim setting = CType(dlg, frmSetting)
@@ -67,14 +68,22 @@ Public Class DialogTests
 
     <Fact>
     Public Sub StrobeMenuOpensTheStrobeWindow()
-        WithForm(Of frmMovie2)(
+        WithForm(Of frmMovie4)(
             Sub(frm)
+                Assert.True(frm.ストロボ写真作成SToolStripMenuItem.Enabled)
                 frm.ストロボ写真作成SToolStripMenuItem.PerformClick()
                 Dim flash = Application.OpenForms.OfType(Of frmFlash)().Single()
                 Assert.True(flash.Visible)
                 flash.Close()
             End Sub)
     End Sub
+
+    ''' <summary>tmp.bmp in the program's folder, deleted so that a test sees it written.</summary>
+    Private Shared Function FreshTmpBmp() As String
+        Dim tmp As String = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(frmFlash).Assembly.Location), "tmp.bmp")
+        IO.File.Delete(tmp)
+        Return tmp
+    End Function
 
     Private Shared Function Paint(ByVal frm As frmFlash, ByVal colour As Color) As Color
         frm.PictureBox1.BackColor = colour
@@ -87,8 +96,7 @@ Public Class DialogTests
     Public Sub CaptureBlendsAtTheChosenOpacityAndClearAndSaveWork()
         WithForm(Of frmFlash)(
             Sub(frm)
-                Dim tmp As String = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(frmFlash).Assembly.Location), "tmp.bmp")
-                IO.File.Delete(tmp)
+                Dim tmp As String = FreshTmpBmp()
                 frm.tscBox6.SelectedIndex = 0
                 Paint(frm, Color.FromArgb(200, 0, 100))
                 frm.tsbCapture.PerformClick()
@@ -117,8 +125,7 @@ Public Class DialogTests
     Public Sub GrabButtonCopiesTheMovieAreaToClipboardFileAndPicture()
         WithForm(Of frmFlash)(
             Sub(frm)
-                Dim tmp As String = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(frmFlash).Assembly.Location), "tmp.bmp")
-                IO.File.Delete(tmp)
+                Dim tmp As String = FreshTmpBmp()
                 Dim colour = Paint(frm, Color.FromArgb(30, 60, 90))
                 frm.ToolStripButton1.PerformClick()
                 Assert.Equal(colour.ToArgb(), CType(frm.PictureBox2.Image, Bitmap).GetPixel(5, 5).ToArgb())
