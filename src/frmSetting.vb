@@ -18,9 +18,10 @@ Public Class frmSetting
             l_frmMain = Application.OpenForms(0)
             l_txtSeek = New TextBox() {txtSeek1, txtSeek2, txtSeek3, txtSeek4}
             For intNo As Integer = 1 To 4
-                lblSeek(intNo - 1).Visible = HasSeek(intNo)
-                l_txtSeek(intNo - 1).Visible = HasSeek(intNo)
-                If HasSeek(intNo) Then l_txtSeek(intNo - 1).Text = CallByName(l_frmMain, "Seek" & intNo, CallType.Get)
+                Dim blnSeek As Boolean = HasSeek(intNo)
+                lblSeek(intNo - 1).Visible = blnSeek
+                l_txtSeek(intNo - 1).Visible = blnSeek
+                If blnSeek Then l_txtSeek(intNo - 1).Text = CallByName(l_frmMain, "Seek" & intNo, CallType.Get)
             Next
         Catch ex As Exception
             MessageBox.Show("frmSetting" & vbCrLf & ex.Message)
