@@ -166,6 +166,8 @@ Public Class frmMovie2
         Dim pic_D As PictureBox = Nothing
 
         Try
+            l_lngX = Me.PointToClient(New Point(e.X, e.Y)).X
+            l_lngY = Me.PointToClient(New Point(e.X, e.Y)).Y
             str_Alias = ""
             strFN_D = ""
             lngViewTop = 0
@@ -1414,10 +1416,6 @@ Public Class frmMovie2
 
     End Sub
 
-    '問題は判定は行われているがD&Dを行う瞬間にマウスポイントが
-    '外れていてドロップされない点
-    'マウスポイントをサイズに合わせてサイズ変更するか・・・
-    '瞬間にマウスポイントの移動を起こさなくする必要性がある
     Private Sub frmMovie4_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
         '※マウス位置はクライアント座標
         l_lngX = e.X

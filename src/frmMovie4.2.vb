@@ -170,6 +170,8 @@ Partial Public Class frmMovie4
         Dim PictureBox As PictureBox
 
         Try
+            l_lngX = Me.PointToClient(New Point(e.X, e.Y)).X
+            l_lngY = Me.PointToClient(New Point(e.X, e.Y)).Y
             videonum = ""
             videomoes = ""
             lng_y = 0

@@ -38,7 +38,7 @@ Public Class PlaybackTests
     End Sub
 
     <Fact>
-    Public Sub DropOpensInThePaneUnderTheMouseAndMissingPathIsRefused()
+    Public Sub DropOpensInThePaneUnderTheDropPointAndMissingPathIsRefused()
         WithForm(Of frmMovie4)(
             Sub(frm)
                 Dim clip As String = WriteWav(1200)
@@ -50,13 +50,31 @@ Public Class PlaybackTests
                 enter = New DragEventArgs(data, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.None)
                 Raise(frm, "OnDragEnter", enter)
                 Assert.Equal(DragDropEffects.Copy, enter.Effect)
-                Raise(frm, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, frm.PictureBox4.Left + 10, frm.PictureBox4.Top + 10, 0))
-                Raise(frm, "OnDragDrop", New DragEventArgs(data, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
+                Drop(frm, data, frm.PictureBox1, frm.PictureBox4)
                 Assert.Equal(IO.Path.GetFileName(clip), frm.tslName4.Text)
                 Assert.Equal("00:00:01'20", frm.tslLength4.Text)
                 Assert.Equal("playing", Mci("status video4 mode"))
                 Assert.Equal("FileName", frm.tslName1.Text)
             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DropInTwoPaneWindowOpensInThePaneUnderTheDropPoint()
+        WithForm(Of frmMovie2)(
+            Sub(frm)
+                Dim clip As String = WriteWav(1300)
+                Drop(frm, New DataObject(DataFormats.FileDrop, {clip}), frm.PictureBox1, frm.PictureBox2)
+                Assert.Equal(IO.Path.GetFileName(clip), frm.tslName2.Text)
+                Assert.Equal("playing", Mci("status video2 mode"))
+                Assert.NotEqual("playing", Mci("status video1 mode"))
+            End Sub)
+    End Sub
+
+    ''' <summary>Drops the data on a pane with the mouse last moved over another pane.</summary>
+    Private Sub Drop(ByVal frm As Form, ByVal data As DataObject, ByVal mouseOver As PictureBox, ByVal target As PictureBox)
+        Raise(frm, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, mouseOver.Left + 10, mouseOver.Top + 10, 0))
+        Dim point As Point = frm.PointToScreen(New Point(target.Left + 10, target.Top + 10))
+        Raise(frm, "OnDragDrop", New DragEventArgs(data, 0, point.X, point.Y, DragDropEffects.Copy, DragDropEffects.Copy))
     End Sub
 
     <Fact>
