@@ -166,8 +166,9 @@ Public Class frmMovie2
         Dim pic_D As PictureBox = Nothing
 
         Try
-            l_lngX = Me.PointToClient(New Point(e.X, e.Y)).X
-            l_lngY = Me.PointToClient(New Point(e.X, e.Y)).Y
+            Dim pntDrop As Point = Me.PointToClient(New Point(e.X, e.Y))
+            l_lngX = pntDrop.X
+            l_lngY = pntDrop.Y
             str_Alias = ""
             strFN_D = ""
             lngViewTop = 0

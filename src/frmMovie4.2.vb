@@ -170,8 +170,9 @@ Partial Public Class frmMovie4
         Dim PictureBox As PictureBox
 
         Try
-            l_lngX = Me.PointToClient(New Point(e.X, e.Y)).X
-            l_lngY = Me.PointToClient(New Point(e.X, e.Y)).Y
+            Dim pntDrop As Point = Me.PointToClient(New Point(e.X, e.Y))
+            l_lngX = pntDrop.X
+            l_lngY = pntDrop.Y
             videonum = ""
             videomoes = ""
             lng_y = 0
