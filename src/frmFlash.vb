@@ -12,8 +12,8 @@ Public Class frmFlash
     ''' </summary>
     Dim l_pntClientPoint As Point
     ''' <summary>
-    ''' Height of the menu and the two tool strips, set by ResizeEvents2 for the fixed sizes; both
-    ''' picture boxes sit this far below the client top.
+    ''' Height of the menu and the two tool strips, set by ResizeEvents2; both picture boxes sit
+    ''' this far below the client top.
     ''' </summary>
     Dim l_lngViewTop As Long
     Dim l_lngViewWidth As Long
@@ -150,6 +150,7 @@ Public Class frmFlash
             tslLabelName = Nothing
             hsLabel = Nothing
 
+            If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
             strVar = "video1"
             tslLabelLength = tslLength1
             lngStart = l_lngViewTop
@@ -160,7 +161,6 @@ Public Class frmFlash
 
             ' The old movie is stopped and closed before reopening because the alias "video1" is
             ' reused.
-            OpenFileDialog1.ShowDialog()
             strFile = OpenFileDialog1.FileName
             strName = IO.Path.GetFileName(strFile)
 
@@ -321,9 +321,8 @@ Public Class frmFlash
 
             strVar = "video1"
 
-            ' A result outside 0..Maximum throws on this assignment, so the message shows and no
-            ' seek is made.
-            HScrollBar1.Value = HScrollBar1.Value + lngVar1
+            ' A result outside 0..Maximum stops at that end.
+            HScrollBar1.Value = Math.Min(Math.Max(HScrollBar1.Value + lngVar1, HScrollBar1.Minimum), HScrollBar1.Maximum)
             hsLabel = HScrollBar1
             tslLabel = tslPosition1
             Call mPause(strVar)
@@ -514,7 +513,6 @@ Public Class frmFlash
                     l_lngViewHeight = 320
 
                 ' Window Size mode: the panes follow the form and the form is not resized.
-                ' l_lngViewTop keeps whatever value it had before.
                 Case CStr(6)
                     l_blnResize = True
                     l_lngViewWidth = CLng(Me.Width / 2)
@@ -530,9 +528,9 @@ Public Class frmFlash
             lngVar2 = l_lngViewWidth
             Call mSendString("put video2 destination  at 0 0 " & CStr(l_lngViewWidth) & " " & CStr(l_lngViewHeight))
 
+            l_lngViewTop = MenuStrip1.Height + ToolStrip1.Height + ToolStrip2.Height
             If l_blnResize Then
             Else
-                l_lngViewTop = MenuStrip1.Height + ToolStrip1.Height + ToolStrip2.Height
                 Me.ClientSize = New Size(CInt(l_lngViewWidth * 2), CInt(l_lngViewTop + l_lngViewHeight + StatusStrip1.Height))
             End If
 
@@ -542,7 +540,8 @@ Public Class frmFlash
             PictureBox1.ClientSize = New Size(CInt(l_lngViewWidth), CInt(l_lngViewHeight))
             PictureBox2.ClientSize = New Size(CInt(l_lngViewWidth), CInt(l_lngViewHeight))
             ' Same size as PictureBox1, so captures land 1:1; a new 32bpp ARGB bitmap starts fully
-            ' transparent.
+            ' transparent. The previous one is released first.
+            If oldBmp IsNot Nothing Then oldBmp.Dispose()
             oldBmp = New Bitmap(PictureBox1.Width, PictureBox1.Height, PixelFormat.Format32bppArgb)
 
             PictureBox2.Image = oldBmp
@@ -632,14 +631,18 @@ Public Class frmFlash
                         New Rectangle(0, 0, bmp.Width, bmp.Height), _
                         0, 0, bmp.Width, bmp.Height, _
                         GraphicsUnit.Pixel, ia)
+            gr.Dispose()
+            ia.Dispose()
 
             ' Drawing into the Image does not repaint the control, so it is refreshed by hand.
+            PictureBox2.Image = oldBmp
             PictureBox2.Refresh()
 
         Finally
             If Not g Is Nothing Then
                 g.Dispose()
             End If
+            bmp.Dispose()
         End Try
 
     End Sub

@@ -99,6 +99,7 @@ Public Class frmMovie1
             tsl_2 = Nothing
             HS = Nothing
 
+            If Me.OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
             strViewort = "video1"
             tsl_1 = Me.tslLength1
             lngTop = l_lngViewTop
@@ -108,7 +109,6 @@ Public Class frmMovie1
             ' not follow playback.
             l_blnMovie1 = True
             tsl_2 = Me.tslName1
-            Me.OpenFileDialog1.ShowDialog()
             strFilename = Me.OpenFileDialog1.FileName
             strBuf = System.IO.Path.GetFileName(strFilename)
             ' Every file reuses the alias "video1", so it is stopped and closed before the new

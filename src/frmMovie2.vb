@@ -352,7 +352,7 @@ Public Class frmMovie2
     Private Sub frmForm1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         My.Settings.lngfrmTop = Me.Top
         My.Settings.lngfrmLeft = Me.Left
-        My.Settings.intViewMode = CType(tscBox5.SelectedItem, ComboItem).strCode
+        If tscBox5.SelectedItem IsNot Nothing Then My.Settings.intViewMode = CType(tscBox5.SelectedItem, ComboItem).strCode
         My.Settings.lngSeek1 = l_lngSeek1
         My.Settings.lngSeek2 = l_lngSeek2
         My.Settings.intViewMode = l_intViewMode
@@ -385,10 +385,10 @@ Public Class frmMovie2
             End With
 
 
-            ' The saved value is used as a list index here, so it must lie between 0 and 7.
-            ' Setting it raises SelectedIndexChanged, which sizes the panes and the form before
-            ' the saved location is applied.
-            tscBox5.SelectedIndex = My.Settings.intViewMode
+            ' The saved value is used as a list index here, with the free-size code 99 at the last
+            ' index, 7. Setting it raises SelectedIndexChanged, which sizes the panes and the form
+            ' before the saved location is applied.
+            tscBox5.SelectedIndex = IIf(My.Settings.intViewMode = 99, tscBox5.Items.Count - 1, My.Settings.intViewMode)
 
             'ステータスバーにバージョンを表示
             tssLabel1.Text = "System Version " & _
@@ -448,6 +448,8 @@ Public Class frmMovie2
             lngLength1 = 0
             lngLength2 = 0
 
+            If Me.OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+
             Select Case sender.tag
                 Case 1
                     str_Alias = "video1"
@@ -471,8 +473,6 @@ Public Class frmMovie2
                     l_blnMovie1 = True
                     l_blnMovie2 = True
             End Select
-
-            Me.OpenFileDialog1.ShowDialog()
 
             str_Path = OpenFileDialog1.FileName
             str_Filename = Path.GetFileName(str_Path)
@@ -1195,23 +1195,22 @@ Public Class frmMovie2
                 targetbe2 = 0
             End If
 
-            ' Value throws when the result falls outside Minimum..Maximum. For example, a bar at
-            ' 500 ms stepped back by 1000 ms gives -500, the message box appears, and no seek is
-            ' sent. With tag 5 the first bar may already have moved when the second one throws.
+            ' A result outside Minimum..Maximum stops at that end. For example, a bar at 500 ms
+            ' stepped back by 1000 ms goes to 0, and with tag 5 each bar stops at its own end.
             Select Case intMode
                 Case 1
                     targetAlias = "video1"
-                    HScrollBar1.Value = HScrollBar1.Value + targetbe1
+                    HScrollBar1.Value = Math.Min(Math.Max(HScrollBar1.Value + targetbe1, HScrollBar1.Minimum), HScrollBar1.Maximum)
                     targetHsb = HScrollBar1
                     lngLabel = tslPosition1
                 Case 2
                     targetAlias = "video2"
-                    HScrollBar2.Value = HScrollBar2.Value + targetbe2
+                    HScrollBar2.Value = Math.Min(Math.Max(HScrollBar2.Value + targetbe2, HScrollBar2.Minimum), HScrollBar2.Maximum)
                     targetHsb = HScrollBar2
                     lngLabel = tslPosition2
                 Case 5 'ViewAll
-                    HScrollBar1.Value = HScrollBar1.Value + targetbe1
-                    HScrollBar2.Value = HScrollBar2.Value + targetbe2
+                    HScrollBar1.Value = Math.Min(Math.Max(HScrollBar1.Value + targetbe1, HScrollBar1.Minimum), HScrollBar1.Maximum)
+                    HScrollBar2.Value = Math.Min(Math.Max(HScrollBar2.Value + targetbe2, HScrollBar2.Minimum), HScrollBar2.Maximum)
             End Select
 
             ' Each clip is paused before the seek, so after stepping it stays still on the new
@@ -1315,10 +1314,12 @@ Public Class frmMovie2
                 '繰り返しフラグが有効なら…
                 If l_blnMovie1_Rep = True Then
                     ' A restart happens only when the position read back equals the length
-                    ' exactly. The flag stays true, so a finished clip without repeat keeps being
-                    ' polled on each tick.
+                    ' exactly. A finished clip without repeat is marked as not playing, with its
+                    ' bar back at 0.
                     mPlay("video1", 0, "")
                 Else
+                    l_blnMovie1 = False
+                    HScrollBar1.Value = 0
                     tsbPlay1.Image = Me.ImageList1.Images("Forward")
                 End If
             End If
@@ -1338,6 +1339,8 @@ Public Class frmMovie2
                 If l_blnMovie2_Rep = True Then
                     mPlay("video2", 0, "")
                 Else
+                    l_blnMovie2 = False
+                    HScrollBar2.Value = 0
                     tsbPlay2.Image = Me.ImageList1.Images("Forward")
                 End If
             End If

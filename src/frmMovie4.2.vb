@@ -385,7 +385,7 @@ Partial Public Class frmMovie4
 
         My.Settings.lngfrmTop = Me.Top
         My.Settings.lngfrmLeft = Me.Left
-        My.Settings.intViewMode = CType(tscBox5.SelectedItem, ComboItem).strCode
+        If tscBox5.SelectedItem IsNot Nothing Then My.Settings.intViewMode = CType(tscBox5.SelectedItem, ComboItem).strCode
         My.Settings.lngSeek1 = l_lngSeek1
         My.Settings.lngSeek2 = l_lngSeek2
         My.Settings.lngSeek3 = l_lngSeek3
@@ -415,11 +415,11 @@ Partial Public Class frmMovie4
             tscBox5.Items.Add(New ComboItem("480×320", 5))
             tscBox5.Items.Add(New ComboItem("800×600", 6))
             tscBox5.Items.Add(New ComboItem("フリーサイズ", 99))
-            ' The saved mode is used directly as a list index. Codes 0 to 6 sit at the same
-            ' indices, but the free-size code 99 sits at index 7. A saved value outside 0..7
-            ' throws here, and the Catch then skips restoring the window location, seek positions
-            ' and view mode below.
-            tscBox5.SelectedIndex = My.Settings.intViewMode
+            ' The saved mode is used as a list index. Codes 0 to 6 sit at the same indices, and
+            ' the free-size code 99 is read as index 7, where it sits. Any other value outside
+            ' 0..7 throws here, and the Catch then skips restoring the window location, seek
+            ' positions and view mode below.
+            tscBox5.SelectedIndex = IIf(My.Settings.intViewMode = 99, tscBox5.Items.Count - 1, My.Settings.intViewMode)
 
             Me.Location = New System.Drawing.Point(My.Settings.lngfrmLeft, My.Settings.lngfrmTop)
             l_lngSeek1 = CType(My.Settings.lngSeek1, Long)

@@ -33,6 +33,8 @@ Partial Public Class frmMovie4
             hsbCurrent = Nothing
             picCurrent = Nothing
 
+            If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+
             'タグによる変数切り替え
             Select Case sender.tag
                 Case 1
@@ -78,8 +80,6 @@ Partial Public Class frmMovie4
                     l_blnMovie4 = True
             End Select
 
-
-            OpenFileDialog1.ShowDialog()
 
             strFilename = OpenFileDialog1.FileName
             strName = System.IO.Path.GetFileName(strFilename)

@@ -259,31 +259,31 @@ Partial Public Class frmMovie4
                 Case 1
                     l_strMovie = "video1"
                     ' The bar is moved before seeking because the label and the seek both read the
-                    ' bar value. A step that would take Value out of range throws and is caught
-                    ' below, so neither the label nor the player changes.
-                    HScrollBar1.Value = HScrollBar1.Value + l_SeekTime1
+                    ' bar value. A step past either end stops at Minimum or Maximum, as in
+                    ' frmMovie1.
+                    HScrollBar1.Value = Math.Min(Math.Max(HScrollBar1.Value + l_SeekTime1, HScrollBar1.Minimum), HScrollBar1.Maximum)
                     l_ScrollBar = HScrollBar1
                     l_ToolStripLabel = tslPosition1
                 Case 2
                     l_strMovie = "video2"
-                    HScrollBar2.Value = HScrollBar2.Value + l_SeekTime2
+                    HScrollBar2.Value = Math.Min(Math.Max(HScrollBar2.Value + l_SeekTime2, HScrollBar2.Minimum), HScrollBar2.Maximum)
                     l_ScrollBar = HScrollBar2
                     l_ToolStripLabel = tslPosition2
                 Case 3
                     l_strMovie = "video3"
-                    HScrollBar3.Value = HScrollBar3.Value + l_SeekTime3
+                    HScrollBar3.Value = Math.Min(Math.Max(HScrollBar3.Value + l_SeekTime3, HScrollBar3.Minimum), HScrollBar3.Maximum)
                     l_ScrollBar = HScrollBar3
                     l_ToolStripLabel = tslPosition3
                 Case 4
                     l_strMovie = "video4"
-                    HScrollBar4.Value = HScrollBar4.Value + l_SeekTime4
+                    HScrollBar4.Value = Math.Min(Math.Max(HScrollBar4.Value + l_SeekTime4, HScrollBar4.Minimum), HScrollBar4.Maximum)
                     l_ScrollBar = HScrollBar4
                     l_ToolStripLabel = tslPosition4
                 Case 5
-                    HScrollBar1.Value = HScrollBar1.Value + l_SeekTime1
-                    HScrollBar2.Value = HScrollBar2.Value + l_SeekTime2
-                    HScrollBar3.Value = HScrollBar3.Value + l_SeekTime3
-                    HScrollBar4.Value = HScrollBar4.Value + l_SeekTime4
+                    HScrollBar1.Value = Math.Min(Math.Max(HScrollBar1.Value + l_SeekTime1, HScrollBar1.Minimum), HScrollBar1.Maximum)
+                    HScrollBar2.Value = Math.Min(Math.Max(HScrollBar2.Value + l_SeekTime2, HScrollBar2.Minimum), HScrollBar2.Maximum)
+                    HScrollBar3.Value = Math.Min(Math.Max(HScrollBar3.Value + l_SeekTime3, HScrollBar3.Minimum), HScrollBar3.Maximum)
+                    HScrollBar4.Value = Math.Min(Math.Max(HScrollBar4.Value + l_SeekTime4, HScrollBar4.Minimum), HScrollBar4.Maximum)
             End Select
             ' Mode 5 means all four panes, matching the Tag value 5 on the "All" buttons.
             If intMode = 5 Then
@@ -364,12 +364,14 @@ Partial Public Class frmMovie4
             HScrollBar1.Value = basMCIplay.mGetPositionNum("video1")
             tsbPlay1.Image = ImageList1.Images.Item("pause")
             ' The end of a clip is detected by exact equality of position and length. With repeat
-            ' on, the clip restarts from 0 and the flag stays True; otherwise only the icon goes
-            ' back to play.
+            ' on, the clip restarts from 0 and the flag stays True; otherwise the pane is marked
+            ' as not playing and its bar goes back to 0, so Play starts it again from the start.
             If HScrollBar1.Value = l_lngLength Then
                 If l_blnMovie1_Rep = True Then
                     Call basMCIplay.mPlay("video1", 0, "")
                 Else
+                    l_blnMovie1 = False
+                    HScrollBar1.Value = 0
                     tsbPlay1.Image = ImageList1.Images.Item("play")
                 End If
             End If
@@ -385,6 +387,8 @@ Partial Public Class frmMovie4
                 If l_blnMovie2_Rep = True Then
                     Call basMCIplay.mPlay("video2", 0, "")
                 Else
+                    l_blnMovie2 = False
+                    HScrollBar2.Value = 0
                     tsbPlay2.Image = ImageList1.Images.Item("play")
                 End If
             End If
@@ -400,6 +404,8 @@ Partial Public Class frmMovie4
                 If l_blnMovie3_Rep = True Then
                     Call basMCIplay.mPlay("video3", 0, "")
                 Else
+                    l_blnMovie3 = False
+                    HScrollBar3.Value = 0
                     tsbPlay3.Image = ImageList1.Images.Item("play")
                 End If
             End If
@@ -415,6 +421,8 @@ Partial Public Class frmMovie4
                 If l_blnMovie4_Rep = True Then
                     Call basMCIplay.mPlay("video4", 0, "")
                 Else
+                    l_blnMovie4 = False
+                    HScrollBar4.Value = 0
                     tsbPlay4.Image = ImageList1.Images.Item("play")
                 End If
             End If
@@ -649,8 +657,8 @@ Partial Public Class frmMovie4
         If intVersionChk = 2 Then
             TextBox1.Text = WebBrowser1.DocumentText
             ' The newer-version menu item is hidden only when the stored version string is found
-            ' in the page text at an index above zero; any other result shows it.
-            If TextBox1.Text.IndexOf(My.Settings.strVersion) > 0 Then
+            ' in the page text; otherwise it is shown.
+            If TextBox1.Text.IndexOf(My.Settings.strVersion) >= 0 Then
                 tsmVersion.Visible = False
             Else
                 tsmVersion.Visible = True

@@ -138,8 +138,10 @@ Public Class DialogTests
 
     <Fact>
     Public Sub WindowSizeMakesThePanesFollowTheWindow()
+        Global.FenlaTro.My.MySettings.Default.intViewMode = 6
         WithForm(Of frmFlash)(
             Sub(frm)
+                Assert.Equal(frm.MenuStrip1.Height + frm.ToolStrip1.Height + frm.ToolStrip2.Height, frm.PictureBox1.Top)
                 frm.tscBox5.SelectedIndex = 6
                 frm.Size = New Size(900, 500)
                 Assert.Equal(450, frm.PictureBox1.ClientSize.Width)

@@ -22,6 +22,25 @@ Public Class PlaybackTests
     End Sub
 
     <Fact>
+    Public Sub CancelInTheFileDialogKeepsThePlayingClip()
+        Dim clip As String = WriteWav(2500)
+        WithForm(Of frmMovie4)(Sub(frm) CancelKeepsTheClip(frm.OpenFileDialog1, frm.tsbFileOpen1, frm.tslName1, clip))
+        WithForm(Of frmMovie2)(Sub(frm) CancelKeepsTheClip(frm.OpenFileDialog1, frm.tsbFileOpen1, frm.tslName1, clip))
+        WithForm(Of frmMovie1)(Sub(frm) CancelKeepsTheClip(frm.OpenFileDialog1, frm.tsbFileOpen1, frm.tslName1, clip))
+        WithForm(Of frmFlash)(Sub(frm) CancelKeepsTheClip(frm.OpenFileDialog1, frm.tsbFileOpen1, frm.tslName1, clip))
+    End Sub
+
+    Private Sub CancelKeepsTheClip(ByVal dialog As OpenFileDialog, ByVal button As ToolStripItem, ByVal name As ToolStripItem, ByVal clip As String)
+        OpenWith(dialog, button, clip)
+        Pump(200)
+        dialog.FileName = WriteWav(1200)
+        Assert.Empty(WithDialogs(Sub() button.PerformClick(), cancelFile:=True))
+        Assert.Equal(IO.Path.GetFileName(clip), name.Text)
+        Assert.Equal("playing", Mci("status video1 mode"))
+        Assert.InRange(CLng(Mci("status video1 position")), 150L, 2500L)
+    End Sub
+
+    <Fact>
     Public Sub OpenMenuForAllPanesPlaysTheFileInEach()
         WithForm(Of frmMovie4)(
             Sub(frm)
@@ -141,21 +160,29 @@ Public Class PlaybackTests
     End Sub
 
     <Fact>
-    Public Sub StepButtonsMoveByThePaneStepAndRefusePastTheStart()
+    Public Sub StepButtonsMoveByThePaneStepAndStopAtEitherEnd()
         WithForm(Of frmMovie4)(
             Sub(frm)
                 frm.Seek1 = 1000
                 OpenWith(frm.OpenFileDialog1, frm.tsbFileOpen1, WriteWav(2500))
-                frm.tsbAf1.PerformClick()
+                Assert.Empty(WithDialogs(Sub() frm.tsbBe1.PerformClick()))
                 Assert.Equal("paused", Mci("status video1 mode"))
-                Assert.Equal("1000", Mci("status video1 position"))
-                Assert.Equal("00:00:01'00", frm.tslPosition1.Text)
-                frm.tsbBe1.PerformClick()
-                Assert.Equal(0, frm.HScrollBar1.Value)
-                Dim messages = WithDialogs(Sub() frm.tsbBe1.PerformClick())
-                Assert.Single(messages)
                 Assert.Equal(0, frm.HScrollBar1.Value)
                 Assert.Equal("0", Mci("status video1 position"))
+                frm.tsbAf1.PerformClick()
+                Assert.Equal("1000", Mci("status video1 position"))
+                Assert.Equal("00:00:01'00", frm.tslPosition1.Text)
+                frm.Seek1 = 2000
+                frm.tsbAf1.PerformClick()
+                Assert.Equal(2500, frm.HScrollBar1.Value)
+                Assert.Equal("2500", Mci("status video1 position"))
+            End Sub)
+        WithForm(Of frmFlash)(
+            Sub(frm)
+                OpenWith(frm.OpenFileDialog1, frm.tsbFileOpen1, WriteWav(2500))
+                Assert.Empty(WithDialogs(Sub() frm.tsbBe1.PerformClick()))
+                Assert.Equal("paused", Mci("status video1 mode"))
+                Assert.Equal(0, frm.HScrollBar1.Value)
             End Sub)
     End Sub
 
@@ -206,8 +233,10 @@ Public Class PlaybackTests
                 Threading.Thread.Sleep(400)
                 Pump(150)
                 Assert.Equal("stopped", Mci("status video1 mode"))
-                Assert.Equal(300, frm.HScrollBar1.Value)
+                Assert.Equal(0, frm.HScrollBar1.Value)
                 Assert.Equal("playing", Mci("status video2 mode"))
+                frm.tsbPlay1.PerformClick()
+                Assert.Equal("playing", Mci("status video1 mode"))
             End Sub)
     End Sub
 

@@ -21,6 +21,18 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub SavedFreeSizeIsRestoredWithPositionAndSteps()
+        settings.intViewMode = 99 : settings.lngfrmLeft = 40 : settings.lngfrmTop = 50 : settings.lngSeek2 = 2500
+        Dim check = Sub(frm As Form, sizes As ToolStripComboBox, seek2 As Object)
+                        Assert.Equal("フリーサイズ", sizes.SelectedItem.ToString())
+                        Assert.Equal(New Point(40, 50), frm.Location)
+                        Assert.Equal(2500L, seek2)
+                    End Sub
+        Assert.Empty(WithDialogs(Sub() WithForm(Of frmMovie4)(Sub(frm) check(frm, frm.tscBox5, frm.Seek2))))
+        Assert.Empty(WithDialogs(Sub() WithForm(Of frmMovie2)(Sub(frm) check(frm, frm.tscBox5, frm.Seek2))))
+    End Sub
+
+    <Fact>
     Public Sub Movie2OpensWithTwoPanesSideBySide()
         settings.intViewMode = 1
         WithForm(Of frmMovie2)(
@@ -53,5 +65,24 @@ Public Class StartTests
         Assert.Equal(60L, settings.lngfrmTop)
         Assert.Equal(1500L, settings.lngSeek1)
         Assert.Equal("", Mci("status video1 mode"))
+    End Sub
+
+    <Fact>
+    Public Sub ClosingAfterALoadThatFailedStillSavesAndClosesClips()
+        settings.intViewMode = 42
+        Dim frm4 As frmMovie4 = Nothing
+        Assert.StartsWith("Form1_Load", WithDialogs(Sub() frm4 = Shown(Of frmMovie4)()).Single())
+        OpenWith(frm4.OpenFileDialog1, frm4.tsbFileOpen1, WriteWav(2000))
+        frm4.Seek1 = 1700
+        Assert.Empty(WithDialogs(Sub() frm4.Close()))
+        Assert.Equal(1700L, settings.lngSeek1)
+        Assert.Equal("", Mci("status video1 mode"))
+
+        settings.intViewMode = 42
+        Dim frm2 As frmMovie2 = Nothing
+        Assert.StartsWith("Form1_Load", WithDialogs(Sub() frm2 = Shown(Of frmMovie2)()).Single())
+        frm2.Seek2 = 1800
+        Assert.Empty(WithDialogs(Sub() frm2.Close()))
+        Assert.Equal(1800L, settings.lngSeek2)
     End Sub
 End Class

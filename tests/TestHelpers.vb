@@ -73,11 +73,12 @@ Module TestHelpers
     End Sub
 
     ''' <summary>
-    ''' Runs the action; every modal window that opens meanwhile is closed (file dialogs, message
-    ''' boxes: again on each tick, as a close before the modal loop runs is lost) or handed once
-    ''' to onDialog. Returns the texts of the message boxes.
+    ''' Runs the action; every modal window that opens meanwhile is answered (a file dialog with
+    ''' Open, taking the FileName set before, or Cancel; message boxes are closed: again on each
+    ''' tick, as an answer before the modal loop runs is lost) or handed once to onDialog. Returns
+    ''' the texts of the message boxes.
     ''' </summary>
-    Function WithDialogs(ByVal action As Action, Optional ByVal onDialog As Action(Of Form) = Nothing) As List(Of String)
+    Function WithDialogs(ByVal action As Action, Optional ByVal onDialog As Action(Of Form) = Nothing, Optional ByVal cancelFile As Boolean = False) As List(Of String)
         Dim messages As New List(Of String)
         Dim handled As New List(Of Form)
         Dim t As New Timer With {.Interval = 50}
@@ -86,10 +87,12 @@ Module TestHelpers
                                    If Not frm.Modal OrElse Not frm.Visible Then Continue For
                                    Dim text As FieldInfo = frm.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                                    If text IsNot Nothing AndAlso Not handled.Contains(frm) Then messages.Add(text.GetValue(frm))
-                                   If frm.GetType().Assembly Is GetType(Form).Assembly Then
+                                   If frm.GetType().Assembly IsNot GetType(Form).Assembly Then
+                                       If onDialog IsNot Nothing AndAlso Not handled.Contains(frm) Then frm.BeginInvoke(Sub() onDialog(frm))
+                                   ElseIf text Is Nothing AndAlso frm.AcceptButton IsNot Nothing AndAlso Not cancelFile Then
+                                       frm.AcceptButton.PerformClick()
+                                   Else
                                        frm.Close()
-                                   ElseIf onDialog IsNot Nothing AndAlso Not handled.Contains(frm) Then
-                                       frm.BeginInvoke(Sub() onDialog(frm))
                                    End If
                                    handled.Add(frm)
                                Next
