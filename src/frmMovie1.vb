@@ -42,19 +42,17 @@ Public Class frmMovie1
     End Sub
     Private Sub ToolStrip1_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs)
     End Sub
-    Private Sub frmFlash_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmMovie1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         FormInitialize()
-
-        Dim lswTable As ComboItem
 
         ' The list order matches the codes, so SelectedIndex equals the code passed to
         ' ResizeEvents2.
-        tscBox5.Items.Add(New ComboItem("240×136", CStr(0)))  '   ０
-        tscBox5.Items.Add(New ComboItem("240×180", CStr(1)))  '   １
-        tscBox5.Items.Add(New ComboItem("320×180", CStr(2)))  '   ２
-        tscBox5.Items.Add(New ComboItem("320×240", CStr(3)))  '   ３
-        tscBox5.Items.Add(New ComboItem("480×272", CStr(4)))  '   4
-        tscBox5.Items.Add(New ComboItem("480×320", CStr(5)))  '   5
+        tscBox5.Items.Add(New ComboItem("240×136", "0"))  '   ０
+        tscBox5.Items.Add(New ComboItem("240×180", "1"))  '   １
+        tscBox5.Items.Add(New ComboItem("320×180", "2"))  '   ２
+        tscBox5.Items.Add(New ComboItem("320×240", "3"))  '   ３
+        tscBox5.Items.Add(New ComboItem("480×272", "4"))  '   4
+        tscBox5.Items.Add(New ComboItem("480×320", "5"))  '   5
 
         ' Setting the index raises SelectedIndexChanged, which sets the view size before any file
         ' is opened. The saved value must be from 0 to 5, because there are six items.
@@ -78,52 +76,44 @@ Public Class frmMovie1
 
     End Sub
     Private Sub tsbFileOpen1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbFileOpen1.Click
-        Dim strAlias As String = New String("")
-        Dim strViewort As String
+        Dim strAlias As String
         Dim strBuf As String
         Dim strFilename As String
-        Dim lngHight, lngTop As Long
-        Dim lngLength, lngPosition As Long
-        Dim tsl_1 As ToolStripLabel = Nothing
-        Dim tsl_2 As ToolStripLabel = Nothing
+        Dim lngLength As Long
+        Dim tslLength As ToolStripLabel = Nothing
+        Dim tslName As ToolStripLabel = Nothing
         Dim HS As HScrollBar = Nothing
 
         Try
-            strViewort = ""
             strAlias = ""
-            lngHight = 0
-            lngTop = 0
             lngLength = 0
-            lngPosition = 0
-            tsl_1 = Nothing
-            tsl_2 = Nothing
+            tslLength = Nothing
+            tslName = Nothing
             HS = Nothing
 
             If Me.OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
-            strViewort = "video1"
-            tsl_1 = Me.tslLength1
-            lngTop = l_lngViewTop
-            lngHight = 0
+            strAlias = "video1"
+            tslLength = Me.tslLength1
             HS = HScrollBar1
             ' The flag must be True before TimerSet, or the timer is not enabled and the bar does
             ' not follow playback.
             l_blnMovie1 = True
-            tsl_2 = Me.tslName1
+            tslName = Me.tslName1
             strFilename = Me.OpenFileDialog1.FileName
             strBuf = System.IO.Path.GetFileName(strFilename)
             ' Every file reuses the alias "video1", so it is stopped and closed before the new
             ' open.
-            mStop(strViewort)
-            mClose(strViewort)
+            mStop(strAlias)
+            mClose(strAlias)
             MovieFileOpen(strFilename, "video1", PictureBox1)
             ' Scales the new file to the size chosen in tscBox5.
-            mSendString("put " + strViewort + " destination  at 0 0 " + CStr(l_lngViewWidth) + " " + CStr(l_lngViewHeight))
+            mSendString("put " + strAlias + " destination  at 0 0 " + CStr(l_lngViewWidth) + " " + CStr(l_lngViewHeight))
             ' Milliseconds must be set before the length is read, because the scroll bar range,
             ' its value, the seek step and the 1000 step below all count in milliseconds.
-            mSendString("set " + strViewort + " time format milliseconds")
+            mSendString("set " + strAlias + " time format milliseconds")
 
-            lngLength = mGetLengthNum(strViewort)
-            tsl_1.Text = TimeConvert(lngLength)
+            lngLength = mGetLengthNum(strAlias)
+            tslLength.Text = TimeConvert(lngLength)
 
             HS.Minimum = 0
             HS.Maximum = lngLength
@@ -134,8 +124,8 @@ Public Class frmMovie1
                 HS.SmallChange = 1000
             End If
 
-            mSendString("play " + strViewort)
-            tsl_2.Text = strBuf
+            mSendString("play " + strAlias)
+            tslName.Text = strBuf
             TimerSet()
 
         Catch ex As Exception
@@ -143,9 +133,7 @@ Public Class frmMovie1
         End Try
     End Sub
     Private Function MovieFileOpen2(ByVal strFilename As String, ByVal strAlias As String) As String
-        Dim b As String = New String(vbNullChar, 255)
         Dim strBuf As String
-        b = ""
         strBuf = ""
         Try
             mOpen(strFilename, strAlias)
@@ -205,10 +193,6 @@ Public Class frmMovie1
 
     Private Sub tsbBe1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbBe1.Click
         Try
-            Dim lngBuf As Long
-
-            lngBuf = l_lngSeek1
-
             l_blnMovie1 = False
             ' Tag is read late-bound and converted to Integer for intMode.
             SeekSeek(sender.tag, "-")
@@ -218,7 +202,7 @@ Public Class frmMovie1
         End Try
     End Sub
     Public Sub SeekSeek(ByVal intMode As Integer, ByVal strPM As String)
-        Dim lngSeek1, lngSeek2, lngSeek3, lngSeek4, lngSeek5 As Long
+        Dim lngSeek1 As Long
         Dim strBuf As String = Nothing
         Dim HS As HScrollBar = Nothing
         Dim TSL As ToolStripLabel = Nothing
@@ -230,19 +214,10 @@ Public Class frmMovie1
 
             If strPM = "-" Then
                 lngSeek1 = l_lngSeek1 * -1
-                lngSeek2 = l_lngSeek2 * -1
-                lngSeek3 = l_lngSeek3 * -1
-                lngSeek4 = l_lngSeek4 * -1
             ElseIf strPM = "+" Then
                 lngSeek1 = l_lngSeek1
-                lngSeek2 = l_lngSeek2
-                lngSeek3 = l_lngSeek3
-                lngSeek4 = l_lngSeek4
             Else
                 lngSeek1 = 0
-                lngSeek2 = 0
-                lngSeek3 = 0
-                lngSeek4 = 0
             End If
 
             strBuf = "video1"
@@ -267,10 +242,6 @@ Public Class frmMovie1
     End Sub
     Private Sub tsbAf1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbAf1.Click
         Try
-            Dim lngBuf As Long
-
-            lngBuf = l_lngSeek1
-
             l_blnMovie1 = False
             SeekSeek(sender.tag, "+")
             TimerSet()
@@ -357,7 +328,7 @@ Public Class frmMovie1
             MessageBox.Show("HScrollBar1_Scroll" + Chr(13) + Chr(10) + ex.Message)
         End Try
     End Sub
-    Private Sub frmFlash_Move(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Move
+    Private Sub frmMovie1_Move(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Move
         l_pntScreenPoint = Me.PointToScreen(Me.l_pntClientPoint)
         Me.Text = "Mview41 " + CStr(l_pntScreenPoint.X) + "," + CStr(l_pntScreenPoint.Y + MenuStrip1.Height + ToolStrip1.Height + ToolStrip2.Height)
 
@@ -375,8 +346,6 @@ Public Class frmMovie1
     End Sub
 
     Sub ResizeEvents2(ByVal strMode As String)
-        Dim lngLeft As Long
-        Dim lngTop As Long
         Try
 
             ' strMode is a string compared against numbers. A code outside 0 to 5 keeps the
@@ -402,13 +371,9 @@ Public Class frmMovie1
                     l_lngViewHeight = 320
             End Select
 
-            lngTop = l_lngViewTop
-            lngLeft = 0
 
             mSendString("put " + "video1" + " destination  at 0 0 " + CStr(l_lngViewWidth) + " " + CStr(l_lngViewHeight))
 
-            lngTop = l_lngViewTop
-            lngLeft = l_lngViewWidth
             mSendString("put " + "video2" + " destination  at 0 0 " + CStr(l_lngViewWidth) + " " + CStr(l_lngViewHeight))
 
             l_lngViewTop = MenuStrip1.Height + ToolStrip1.Height + ToolStrip2.Height
@@ -429,7 +394,6 @@ Public Class frmMovie1
     End Sub
 #End Region
     Private Function MovieFileOpen(ByVal strFilename As String, ByVal strAlias As String, ByVal picPicture As System.Windows.Forms.PictureBox) As String
-        Dim b As String = New String(vbNullChar, 255)
         Dim strBuf As String
         strBuf = ""
         Try
