@@ -67,10 +67,9 @@ Public Class frmFlash
             tsbPause1.Image = ImageList1.Images.Item("pause")
             tsbStop1.Image = ImageList1.Images.Item("stop")
 
-            ' Index 12 to 14 depend on the ImageList1 order.
-            tsbCapture.Image = ImageList1.Images.Item(12)
-            tsbCaptureClear.Image = ImageList1.Images.Item(13)
-            tsbCaptureSave.Image = ImageList1.Images.Item(14)
+            tsbCapture.Image = ImageList1.Images.Item("camera.png")
+            tsbCaptureClear.Image = ImageList1.Images.Item("bin.png")
+            tsbCaptureSave.Image = ImageList1.Images.Item("disk.png")
 
         Catch ex As Exception
             MessageBox.Show("Init" + Chr(13) + Chr(10) + ex.Message)
@@ -85,7 +84,7 @@ Public Class frmFlash
     Private Sub frmFlash_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Call FormInitialize()
 
-        ' ResizeEvents2 compares strCode with CStr(0) through CStr(6), so these codes must stay in
+        ' ResizeEvents2 compares strCode with "0" through "6", so these codes must stay in
         ' step with its Select Case.
         tscBox5.Items.Add(New ComboItem("240×136", 0))
         tscBox5.Items.Add(New ComboItem("240×180", 1))
@@ -127,35 +126,27 @@ Public Class frmFlash
     End Sub
 
     Private Sub tsbFileOpen1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbFileOpen1.Click
-        Dim strVar As String = New String("")
+        Dim strAlias As String = New String("")
         Dim strFile As String = ""
         Dim strName As String = ""
-        Dim lngStart As Long = 0
-        Dim lngStop As Long = 0
-        Dim lngNow As Long = 0
         Dim lngLength As Long = 0
         Dim tslLabelLength As ToolStripLabel = Nothing
         Dim tslLabelName As ToolStripLabel = Nothing
-        Dim hsLabel As HScrollBar = Nothing
+        Dim hsbCurrent As HScrollBar = Nothing
 
         Try
 
-            strVar = ""
+            strAlias = ""
             strFile = ""
-            lngStart = 0
-            lngStop = 0
-            lngNow = 0
             lngLength = 0
             tslLabelLength = Nothing
             tslLabelName = Nothing
-            hsLabel = Nothing
+            hsbCurrent = Nothing
 
             If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
-            strVar = "video1"
+            strAlias = "video1"
             tslLabelLength = tslLength1
-            lngStart = l_lngViewTop
-            lngStop = 0
-            hsLabel = HScrollBar1
+            hsbCurrent = HScrollBar1
             l_blnMovie1 = True
             tslLabelName = tslName1
 
@@ -164,27 +155,27 @@ Public Class frmFlash
             strFile = OpenFileDialog1.FileName
             strName = IO.Path.GetFileName(strFile)
 
-            Call mStop(strVar)
-            Call mClose(strVar)
+            Call mStop(strAlias)
+            Call mClose(strAlias)
             Call MovieFileOpen(strFile, "video1", PictureBox1)
-            Call mSendString("put " & strVar & " destination  at 0 0 " & CStr(l_lngViewWidth) & " " & CStr(l_lngViewHeight))
+            Call mSendString("put " & strAlias & " destination  at 0 0 " & l_lngViewWidth & " " & l_lngViewHeight)
             ' The time format must be set before the length is read, so the length, the scroll bar
             ' range and positions are all in milliseconds.
-            Call mSendString("set " & strVar & " time format milliseconds")
-            lngLength = mGetLengthNum(strVar)
+            Call mSendString("set " & strAlias & " time format milliseconds")
+            lngLength = mGetLengthNum(strAlias)
 
 
-            tslLabelLength.Text = TimeConvert((lngLength))
-            hsLabel.Minimum = 0
-            hsLabel.Maximum = lngLength
+            tslLabelLength.Text = TimeConvert(lngLength)
+            hsbCurrent.Minimum = 0
+            hsbCurrent.Maximum = lngLength
             ' Steps of 1000 ms (one second); clips of 1000 ms or less keep the bar's default
             ' steps.
             If lngLength > 1000 Then
-                hsLabel.LargeChange = 1000
-                hsLabel.SmallChange = 1000
+                hsbCurrent.LargeChange = 1000
+                hsbCurrent.SmallChange = 1000
             End If
 
-            Call mSendString("play " & strVar)
+            Call mSendString("play " & strAlias)
             tslLabelName.Text = strName
 
             Call TimerSet()
@@ -200,8 +191,6 @@ Public Class frmFlash
     ''' Same as MovieFileOpen, but the video window is the form itself.
     ''' </summary>
     Private Function MovieFileOpen2(ByVal strFilename As String, ByVal strAlias As String) As String
-        Dim strReturn As String = New String(Chr(0), 255)
-        strReturn = ""
         MovieFileOpen2 = ""
         Try
             Call mOpen(strFilename, strAlias)
@@ -233,7 +222,7 @@ Public Class frmFlash
             tsbPlay1.Image = ImageList1.Images.Item("pause")
         End If
 
-        tslPosition1.Text = TimeConvert((HScrollBar1.Value))
+        tslPosition1.Text = TimeConvert(HScrollBar1.Value)
         ' Current clock time.
         tssLabel2.Text = TimeString
 
@@ -245,18 +234,18 @@ Public Class frmFlash
     Private Sub tsbFF1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbFF1.Click
         '早送り
         Try
-            Dim strVar As String = ""
-            Dim hsLabel As HScrollBar = Nothing
+            Dim strAlias As String = ""
+            Dim hsbCurrent As HScrollBar = Nothing
 
-            strVar = ""
-            hsLabel = Nothing
+            strAlias = ""
+            hsbCurrent = Nothing
 
-            strVar = "video1"
-            hsLabel = HScrollBar1
+            strAlias = "video1"
+            hsbCurrent = HScrollBar1
 
             l_blnMovie1 = False
-            Call mPause(strVar)
-            hsLabel.Value = 0
+            Call mPause(strAlias)
+            hsbCurrent.Value = 0
 
             Call TimerSet()
         Catch ex As Exception
@@ -270,8 +259,6 @@ Public Class frmFlash
     Private Sub tsbBe1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbBe1.Click
         '巻き戻し
         Try
-            Dim ls As Long = 0
-            ls = l_lngSeek1
             l_blnMovie1 = False
             Call SeekSeek(sender.tag, "-")
             Call TimerSet()
@@ -288,46 +275,34 @@ Public Class frmFlash
     ''' </summary>
     Public Sub SeekSeek(ByVal intMode As Integer, ByVal strPM As String)
         'シーク
-        Dim strVar As String = ""
-        Dim hsLabel As HScrollBar = Nothing
+        Dim strAlias As String = ""
+        Dim hsbCurrent As HScrollBar = Nothing
         Dim tslLabel As ToolStripLabel = Nothing
         Try
 
-            Dim lngVar1 As Long
-            Dim lngVar2 As Long
-            Dim lngVar3 As Long
-            Dim lngVar4 As Long
+            Dim lngSeek1 As Long
 
-            strVar = ""
-            hsLabel = Nothing
+            strAlias = ""
+            hsbCurrent = Nothing
             tslLabel = Nothing
 
             If strPM = "-" Then
-                lngVar1 = l_lngSeek1 * -1
-                lngVar2 = l_lngSeek2 * -1
-                lngVar3 = l_lngSeek3 * -1
-                lngVar4 = l_lngSeek4 * -1
+                lngSeek1 = l_lngSeek1 * -1
             ElseIf strPM = "+" Then
-                lngVar1 = l_lngSeek1
-                lngVar2 = l_lngSeek2
-                lngVar3 = l_lngSeek3
-                lngVar4 = l_lngSeek4
+                lngSeek1 = l_lngSeek1
             Else
-                lngVar1 = 0
-                lngVar2 = 0
-                lngVar3 = 0
-                lngVar4 = 0
+                lngSeek1 = 0
             End If
 
-            strVar = "video1"
+            strAlias = "video1"
 
             ' A result outside 0..Maximum stops at that end.
-            HScrollBar1.Value = Math.Min(Math.Max(HScrollBar1.Value + lngVar1, HScrollBar1.Minimum), HScrollBar1.Maximum)
-            hsLabel = HScrollBar1
+            HScrollBar1.Value = Math.Min(Math.Max(HScrollBar1.Value + lngSeek1, HScrollBar1.Minimum), HScrollBar1.Maximum)
+            hsbCurrent = HScrollBar1
             tslLabel = tslPosition1
-            Call mPause(strVar)
-            tslLabel.Text = TimeConvert((hsLabel.Value))
-            Call mSeek(hsLabel.Value, strVar)
+            Call mPause(strAlias)
+            tslLabel.Text = TimeConvert(hsbCurrent.Value)
+            Call mSeek(hsbCurrent.Value, strAlias)
 
         Catch ex As Exception
             MessageBox.Show("tsbAf1_Click" + Chr(13) + Chr(10) + ex.Message)
@@ -339,8 +314,6 @@ Public Class frmFlash
         '前送り
 
         Try
-            Dim ls As Long = 0
-            ls = l_lngSeek1
             l_blnMovie1 = False
             Call SeekSeek(sender.tag, "+")
             Call TimerSet()
@@ -356,19 +329,19 @@ Public Class frmFlash
     Private Sub tsbREW1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbREW1.Click
 
         Try
-            Dim strVar As String = ""
-            Dim hsLabel As HScrollBar = Nothing
+            Dim strAlias As String = ""
+            Dim hsbCurrent As HScrollBar = Nothing
 
-            strVar = ""
-            hsLabel = Nothing
+            strAlias = ""
+            hsbCurrent = Nothing
 
-            strVar = "video1"
+            strAlias = "video1"
 
             l_blnMovie1 = False
 
-            hsLabel = HScrollBar1
-            Call mPause(strVar)
-            hsLabel.Value = 0
+            hsbCurrent = HScrollBar1
+            Call mPause(strAlias)
+            hsbCurrent.Value = 0
 
             Call TimerSet()
         Catch ex As Exception
@@ -384,20 +357,20 @@ Public Class frmFlash
     ''' </summary>
     Private Sub tsbPlay1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbPlay1.Click
         Try
-            Dim strVar As String = ""
-            Dim hsLabel As HScrollBar = Nothing
+            Dim strAlias As String = ""
+            Dim hsbCurrent As HScrollBar = Nothing
 
-            strVar = ""
-            hsLabel = Nothing
+            strAlias = ""
+            hsbCurrent = Nothing
 
-            strVar = "video1"
-            hsLabel = HScrollBar1
-            Call mPause(strVar)
+            strAlias = "video1"
+            hsbCurrent = HScrollBar1
+            Call mPause(strAlias)
             If l_blnMovie1 Then
                 l_blnMovie1 = False
             Else
                 l_blnMovie1 = True
-                Call mPlay(strVar, hsLabel.Value, "")
+                Call mPlay(strAlias, hsbCurrent.Value, "")
             End If
 
             Call TimerSet()
@@ -409,13 +382,13 @@ Public Class frmFlash
 
     Private Sub tsbPause1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbPause1.Click
         Try
-            Dim strVar As String = ""
+            Dim strAlias As String = ""
 
-            strVar = ""
+            strAlias = ""
 
-            strVar = "video1"
+            strAlias = "video1"
             l_blnMovie1 = False
-            Call mPause(strVar)
+            Call mPause(strAlias)
 
             Call TimerSet()
         Catch ex As Exception
@@ -427,17 +400,17 @@ Public Class frmFlash
     Private Sub tsbStop1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbStop1.Click
         '停止
         Try
-            Dim strVar As String = ""
-            Dim hsLabel As HScrollBar = Nothing
+            Dim strAlias As String = ""
+            Dim hsbCurrent As HScrollBar = Nothing
 
-            strVar = ""
-            hsLabel = Nothing
+            strAlias = ""
+            hsbCurrent = Nothing
 
-            strVar = "video1"
+            strAlias = "video1"
             l_blnMovie1 = False
-            hsLabel = HScrollBar1
-            Call mStop(strVar)
-            hsLabel.Value = 0
+            hsbCurrent = HScrollBar1
+            Call mStop(strAlias)
+            hsbCurrent.Value = 0
 
             ' Seeks the movie to the bar's 0 and updates the position label.
             Call SeekSeek(sender.tag, "0")
@@ -484,8 +457,6 @@ Public Class frmFlash
     ''' 320×240, so ClientSize is 640 wide and l_lngViewTop + 240 + status height tall.
     ''' </summary>
     Public Sub ResizeEvents2(ByVal strMode As String)
-        Dim lngVar1 As Long
-        Dim lngVar2 As Long
 
         Try
             ' Cleared first so that only mode 6 lets frmFlash_Resize call back here; setting
@@ -493,40 +464,36 @@ Public Class frmFlash
             l_blnResize = False
 
             Select Case strMode
-                Case CStr(0)
+                Case "0"
                     l_lngViewWidth = 240
                     l_lngViewHeight = 136
-                Case CStr(1)
+                Case "1"
                     l_lngViewWidth = 240
                     l_lngViewHeight = 180
-                Case CStr(2)
+                Case "2"
                     l_lngViewWidth = 320
                     l_lngViewHeight = 180
-                Case CStr(3)
+                Case "3"
                     l_lngViewWidth = 320
                     l_lngViewHeight = 240
-                Case CStr(4)
+                Case "4"
                     l_lngViewWidth = 480
                     l_lngViewHeight = 272
-                Case CStr(5)
+                Case "5"
                     l_lngViewWidth = 480
                     l_lngViewHeight = 320
 
                 ' Window Size mode: the panes follow the form and the form is not resized.
-                Case CStr(6)
+                Case "6"
                     l_blnResize = True
                     l_lngViewWidth = CLng(Me.Width / 2)
                     l_lngViewHeight = CLng(Me.Height - ToolStrip1.Height * 3 - MenuStrip1.Height - StatusStrip1.Height)
             End Select
 
-            lngVar1 = l_lngViewTop
-            lngVar2 = 0
 
-            Call mSendString("put video1 destination  at 0 0 " & CStr(l_lngViewWidth) & " " & CStr(l_lngViewHeight))
+            Call mSendString("put video1 destination  at 0 0 " & l_lngViewWidth & " " & l_lngViewHeight)
 
-            lngVar1 = l_lngViewTop
-            lngVar2 = l_lngViewWidth
-            Call mSendString("put video2 destination  at 0 0 " & CStr(l_lngViewWidth) & " " & CStr(l_lngViewHeight))
+            Call mSendString("put video2 destination  at 0 0 " & l_lngViewWidth & " " & l_lngViewHeight)
 
             l_lngViewTop = MenuStrip1.Height + ToolStrip1.Height + ToolStrip2.Height
             If l_blnResize Then
@@ -558,7 +525,6 @@ Public Class frmFlash
     ''' </summary>
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
         Dim bmp As Bitmap
-        Dim r As Rectangle
 
         bmp = New Bitmap(PictureBox1.Size.Width, PictureBox1.Size.Height)
 
@@ -577,7 +543,6 @@ Public Class frmFlash
     End Sub
 
     Private Function MovieFileOpen(ByVal strFilename As String, ByVal strAlias As String, ByVal picPicture As PictureBox) As String
-        Dim strReturn As String = New String(Chr(0), 255)
         MovieFileOpen = ""
         Try
             Call mOpen(strFilename, strAlias)
