@@ -98,34 +98,26 @@ Public Class frmMovie2
             tsbSetting.Image = Me.ImageList1.Images("tool")
             tsbBookm1.Image = Me.ImageList1.Images("capture")
 
-            ' These index lookups replace the image set by key "openfolder" above. Indexes 0 and 1
-            ' are the entries keyed monitaro1.ico and monitaro2.ico in the designer, so reordering
-            ' ImageList1 changes these icons.
-            tsbFileOpen1.Image = Me.ImageList1.Images(0)
-            tsbFileOpen2.Image = Me.ImageList1.Images(1)
+            ' These replace the image set by key "openfolder" above, so each open button shows its
+            ' own pane's icon.
+            tsbFileOpen1.Image = Me.ImageList1.Images("monitaro1.ico")
+            tsbFileOpen2.Image = Me.ImageList1.Images("monitaro2.ico")
 
 
             ' The right-pane and both-pane buttons copy the left-pane images. This block must stay
             ' after the keyed assignments above, or it copies designer images instead.
-            tsbFF1.Image = tsbFF1.Image
             tsbFF2.Image = tsbFF1.Image
             tsbFFAll.Image = tsbFF1.Image
-            tsbBe1.Image = tsbBe1.Image
             tsbBe2.Image = tsbBe1.Image
             tsbBeAll.Image = tsbBe1.Image
-            tsbAf1.Image = tsbAf1.Image
             tsbAf2.Image = tsbAf1.Image
             tsbAfAll.Image = tsbAf1.Image
-            tsbREW1.Image = tsbREW1.Image
             tsbREW2.Image = tsbREW1.Image
             tsbREWAll.Image = tsbREW1.Image
-            tsbPlay1.Image = tsbPlay1.Image
             tsbPlay2.Image = tsbPlay1.Image
             tsbPlayAll.Image = tsbPlay1.Image
-            tsbPause1.Image = tsbPause1.Image
             tsbPause2.Image = tsbPause1.Image
             tsbPauseAll.Image = tsbPause1.Image
-            tsbStop1.Image = tsbStop1.Image
             tsbStop2.Image = tsbStop1.Image
             tsbStopAll.Image = tsbStop1.Image
             tsbRepetition2.Image = tsbRepetition1.Image
@@ -145,7 +137,7 @@ Public Class frmMovie2
     '動画を再生する場所、大きさを決定
     '小さな数字のAliasを使用する、
     'video1,2にて問題発生のため
-    Private Sub frmMovie4_DragDrop(ByVal sender As Object, _
+    Private Sub frmMovie2_DragDrop(ByVal sender As Object, _
                                    ByVal e As System.Windows.Forms.DragEventArgs) _
                                    Handles MyBase.DragDrop
         ' FileDrop data is an array of full paths. Only element 0 is opened, even when several
@@ -153,10 +145,6 @@ Public Class frmMovie2
         Dim aryFileName As String() = CType( _
                    e.Data.GetData(DataFormats.FileDrop), String())
         Dim l_lngLength As Long
-        Dim lngLength1 As Long
-        Dim lngLength2 As Long
-        Dim lngViewTop As Long
-        Dim lngViewWidth As Long
         Dim str_Alias As String
         Dim strFileName_D As String
         Dim strFN_D As String = New String("")
@@ -171,10 +159,6 @@ Public Class frmMovie2
             l_lngY = pntDrop.Y
             str_Alias = ""
             strFN_D = ""
-            lngViewTop = 0
-            lngViewWidth = 0
-            lngLength1 = 0
-            lngLength2 = 0
 
             'クライアント座標に対してどこにD&D(ドラック&ドロップ)されたかをみて
             'そのコントロールのタグに"1"をセット 
@@ -203,8 +187,6 @@ Public Class frmMovie2
                 Case 1
                     str_Alias = "video1"
                     tsl_D = tslLength1
-                    lngViewTop = l_lngViewTop
-                    lngViewWidth = 0
                     hsb_d = HScrollBar1
                     l_blnMovie1 = True
                     tsl_Filename = tslName1
@@ -212,8 +194,6 @@ Public Class frmMovie2
                 Case 2
                     str_Alias = "video2"
                     tsl_D = tslLength2
-                    lngViewTop = l_lngViewTop
-                    lngViewWidth = l_lngViewWidth
                     hsb_d = HScrollBar2
                     l_blnMovie2 = True
                     tsl_Filename = tslName2
@@ -246,13 +226,9 @@ Public Class frmMovie2
                 MovieFileOpen(strFileName_D, "video2", PictureBox2)
 
                 'データの再生場所を指定
-                lngViewTop = l_lngViewTop
-                lngViewWidth = 0
                 ' The origin is 0 0 because MovieFileOpen attached each alias to its own picture
                 ' box window. Destination coordinates are relative to that box, not to the form.
                 mSendString("put video1 destination  at 0 0 " & l_lngViewWidth & " " & l_lngViewHeight)
-                lngViewTop = l_lngViewTop
-                lngViewWidth = l_lngViewWidth
                 mSendString("put video2 destination  at 0 0 " & l_lngViewWidth & " " & l_lngViewHeight)
 
                 '時間の単位を変化
@@ -325,7 +301,7 @@ Public Class frmMovie2
     End Sub
 
     'マウスD&D(ドラック&ドロップ)
-    Private Sub frmMovie4_DragEnter(ByVal sender As Object, _
+    Private Sub frmMovie2_DragEnter(ByVal sender As Object, _
                                    ByVal e As System.Windows.Forms.DragEventArgs) _
                                    Handles MyBase.DragEnter
         ' The Copy effect is set only when every dropped path is an existing file. A missing path
@@ -349,7 +325,7 @@ Public Class frmMovie2
     '   Close
     ' ******************************************************************
 
-    Private Sub frmForm1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+    Private Sub frmMovie2_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         My.Settings.lngfrmTop = Me.Top
         My.Settings.lngfrmLeft = Me.Left
         If tscBox5.SelectedItem IsNot Nothing Then My.Settings.intViewMode = CType(tscBox5.SelectedItem, ComboItem).strCode
@@ -365,7 +341,7 @@ Public Class frmMovie2
     '   メインフォームロード
     ' ******************************************************************
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmMovie2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Try
             '初期化プロシージャー呼出し
@@ -420,19 +396,14 @@ Public Class frmMovie2
     '   開く
     ' ******************************************************************
 
-    Private Sub tsbFileOpne1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+    Private Sub tsbFileOpen1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
     Handles tsbFileOpen1.Click, tsbFileOpen2.Click, tsbFileOpenAll.Click
 
         ' This open path is shared by the three open buttons and the File menu items, which call
         ' PerformClick. Tag 5 loads the chosen file into both panes; tags 1 and 2 reopen only
         ' their own alias.
         Dim l_lngLength As Long
-        Dim lngLength1 As Long
-        Dim lngLength2 As Long
-        Dim lngViewTop As Long
-        Dim lngViewWidth As Long
         Dim str_Alias As String
-        Dim strFind As String = New String("")
         Dim str_Path As String
         Dim str_Filename As String
         Dim tsl As ToolStripLabel = Nothing
@@ -442,11 +413,6 @@ Public Class frmMovie2
 
         Try
             str_Alias = ""
-            strFind = ""
-            lngViewTop = 0
-            lngViewWidth = 0
-            lngLength1 = 0
-            lngLength2 = 0
 
             If Me.OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
 
@@ -454,8 +420,6 @@ Public Class frmMovie2
                 Case 1
                     str_Alias = "video1"
                     tsl = tslLength1
-                    lngViewTop = l_lngViewTop
-                    lngViewWidth = 0
                     hsb = HScrollBar1
                     l_blnMovie1 = True
                     tsl_Filename = tslName1
@@ -463,8 +427,6 @@ Public Class frmMovie2
                 Case 2
                     str_Alias = "video2"
                     tsl = tslLength2
-                    lngViewTop = l_lngViewTop
-                    lngViewWidth = l_lngViewWidth
                     hsb = HScrollBar2
                     l_blnMovie2 = True
                     tsl_Filename = tslName2
@@ -489,11 +451,7 @@ Public Class frmMovie2
                 MovieFileOpen(str_Path, "video2", PictureBox2)
 
                 'データの再生場所を指定
-                lngViewTop = l_lngViewTop
-                lngViewWidth = 0
                 mSendString("put video1 destination  at 0 0 " & l_lngViewWidth & " " & l_lngViewHeight)
-                lngViewTop = l_lngViewTop
-                lngViewWidth = l_lngViewWidth
                 mSendString("put video2 destination  at 0 0 " & l_lngViewWidth & " " & l_lngViewHeight)
 
                 '時間の単位を変化
@@ -569,9 +527,7 @@ Public Class frmMovie2
 
     Private Function MovieFileOpen2(ByVal strFilename As String, _
                                    ByVal strAlias As String) As String
-        Dim str_Alias As String = New String(vbNullChar, 255)
 
-        str_Alias = ""
         MovieFileOpen2 = ""
         Try
             '動画ファイルをオープン
@@ -597,7 +553,6 @@ Public Class frmMovie2
     Private Function MovieFileOpen(ByVal strFilename As String, _
                                    ByVal strAlias As String, _
                                    ByVal picPicture As PictureBox) As String
-        Dim str_Alias As String = New String(vbNullChar, 255)
 
         MovieFileOpen = ""
         Try
@@ -671,8 +626,8 @@ Public Class frmMovie2
 #Region "ResizeEvents"
     ''' <summary>
     ''' Sizes both panes for a combo code and points both aliases at them. The Case labels compare
-    ''' strMode as a number, while the test at 658 compares it as text; both agree for the codes
-    ''' added in Form1_Load.
+    ''' strMode as a number, while the free-size test below compares it as text; both agree for
+    ''' the codes added in frmMovie2_Load.
     ''' </summary>
     Public Sub ResizeEvents(ByVal strMode As String)
         Dim strCmdName As String
@@ -842,7 +797,7 @@ Public Class frmMovie2
     Private Sub tscBox5_SelectedIndexChanged(ByVal sender As System.Object, _
            ByVal e As System.EventArgs) Handles tscBox5.SelectedIndexChanged
         Try
-            ' This also runs when Form1_Load restores the saved index, which is how the panes get
+            ' This also runs when frmMovie2_Load restores the saved index, which is how the panes get
             ' their size at startup.
             Me.ResizeEvents(CType(tscBox5.SelectedItem, ComboItem).strCode)
         Catch ex As Exception
@@ -860,10 +815,8 @@ Public Class frmMovie2
 #Region "ウィンドウクローズ"
 
     Private Sub AllClose()
-        Dim l_strAlias As String = New String("")
         Try
             '操作ヘッダーを制御するためにまず、全て閉じる
-            l_strAlias = ""
 
             basMCIplay.mClose("video1")
             basMCIplay.mClose("video2")
@@ -877,10 +830,8 @@ Public Class frmMovie2
 #Region "停止"
 
     Private Sub AllStop()
-        Dim l_strStop As String = New String("")
         Try
             '操作ヘッダーを制御するためにまず、全て停止
-            l_strStop = ""
 
 
             mStop("video1")
@@ -892,10 +843,8 @@ Public Class frmMovie2
     End Sub
 
     Private Sub AllPause()
-        Dim l_strStop As String = New String("")
         Try
             '操作ヘッダーを制御するためにまず、全て停止
-            l_strStop = ""
 
 
             mPause("video1")
@@ -1117,17 +1066,14 @@ Public Class frmMovie2
     ''' Clearing the flag stops Timer1_Tick from overwriting the bar before SeekSeek moves it.
     ''' </summary>
     Private Sub tsbBe1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbBe1.Click, tsbBe2.Click, tsbBeAll.Click
-        Dim lngKeep As Long
 
         Try
 
             Select Case sender.tag
                 Case 1
-                    lngKeep = l_lngSeek1
                     l_blnMovie1 = False
 
                 Case 2
-                    lngKeep = l_lngSeek2
                     l_blnMovie2 = False
                 Case 5
                     l_blnMovie1 = False
@@ -1145,18 +1091,15 @@ Public Class frmMovie2
 
 
     Private Sub tsbAf1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbAf1.Click, tsbAf2.Click, tsbAfAll.Click
-        Dim lngKeep As Long
 
         Try
 
 
             Select Case sender.tag
                 Case 1
-                    lngKeep = l_lngSeek1
                     l_blnMovie1 = False
 
                 Case 2
-                    lngKeep = l_lngSeek2
                     l_blnMovie2 = False
                 Case 5
                     l_blnMovie1 = False
@@ -1179,20 +1122,20 @@ Public Class frmMovie2
     Public Sub SeekSeek(ByVal intMode As Integer, ByVal strPM As String)
         Dim targetAlias As String = ""
         Dim targetHsb As HScrollBar = Nothing
-        Dim lngLabel As ToolStripLabel = Nothing
-        Dim targetbe1 As Long
-        Dim targetbe2 As Long
+        Dim targetLabel As ToolStripLabel = Nothing
+        Dim targetStep1 As Long
+        Dim targetStep2 As Long
 
         Try
             If strPM = "-" Then
-                targetbe1 = l_lngSeek1 * -1
-                targetbe2 = l_lngSeek2 * -1
+                targetStep1 = l_lngSeek1 * -1
+                targetStep2 = l_lngSeek2 * -1
             ElseIf strPM = "+" Then
-                targetbe1 = l_lngSeek1
-                targetbe2 = l_lngSeek2
+                targetStep1 = l_lngSeek1
+                targetStep2 = l_lngSeek2
             Else
-                targetbe1 = 0
-                targetbe2 = 0
+                targetStep1 = 0
+                targetStep2 = 0
             End If
 
             ' A result outside Minimum..Maximum stops at that end. For example, a bar at 500 ms
@@ -1200,17 +1143,17 @@ Public Class frmMovie2
             Select Case intMode
                 Case 1
                     targetAlias = "video1"
-                    HScrollBar1.Value = Math.Min(Math.Max(HScrollBar1.Value + targetbe1, HScrollBar1.Minimum), HScrollBar1.Maximum)
+                    HScrollBar1.Value = Math.Min(Math.Max(HScrollBar1.Value + targetStep1, HScrollBar1.Minimum), HScrollBar1.Maximum)
                     targetHsb = HScrollBar1
-                    lngLabel = tslPosition1
+                    targetLabel = tslPosition1
                 Case 2
                     targetAlias = "video2"
-                    HScrollBar2.Value = Math.Min(Math.Max(HScrollBar2.Value + targetbe2, HScrollBar2.Minimum), HScrollBar2.Maximum)
+                    HScrollBar2.Value = Math.Min(Math.Max(HScrollBar2.Value + targetStep2, HScrollBar2.Minimum), HScrollBar2.Maximum)
                     targetHsb = HScrollBar2
-                    lngLabel = tslPosition2
+                    targetLabel = tslPosition2
                 Case 5 'ViewAll
-                    HScrollBar1.Value = Math.Min(Math.Max(HScrollBar1.Value + targetbe1, HScrollBar1.Minimum), HScrollBar1.Maximum)
-                    HScrollBar2.Value = Math.Min(Math.Max(HScrollBar2.Value + targetbe2, HScrollBar2.Minimum), HScrollBar2.Maximum)
+                    HScrollBar1.Value = Math.Min(Math.Max(HScrollBar1.Value + targetStep1, HScrollBar1.Minimum), HScrollBar1.Maximum)
+                    HScrollBar2.Value = Math.Min(Math.Max(HScrollBar2.Value + targetStep2, HScrollBar2.Minimum), HScrollBar2.Maximum)
             End Select
 
             ' Each clip is paused before the seek, so after stepping it stays still on the new
@@ -1223,7 +1166,7 @@ Public Class frmMovie2
                 mSeek(HScrollBar2.Value, "video2")
             Else
                 mPause(targetAlias)
-                lngLabel.Text = basMCIplay.TimeConvert(targetHsb.Value)
+                targetLabel.Text = basMCIplay.TimeConvert(targetHsb.Value)
                 mSeek(targetHsb.Value, targetAlias)
             End If
         Catch ex As Exception
@@ -1299,18 +1242,18 @@ Public Class frmMovie2
     ''' length is read again on every tick.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        Dim intFLen As Long = 0
+        Dim lngLength As Long = 0
 
         If l_blnMovie1 = True Then
             '長さ
-            intFLen = mGetLengthNum("video1")
+            lngLength = mGetLengthNum("video1")
             'Timeバー値設定
             HScrollBar1.Value = mGetPositionNum("video1")
             ' While playing, the Play button shows the pause icon because pressing it pauses that
             ' pane.
             tsbPlay1.Image = Me.ImageList1.Images("pause")
             '終端までいったら
-            If HScrollBar1.Value = intFLen Then
+            If HScrollBar1.Value = lngLength Then
                 '繰り返しフラグが有効なら…
                 If l_blnMovie1_Rep = True Then
                     ' A restart happens only when the position read back equals the length
@@ -1329,12 +1272,12 @@ Public Class frmMovie2
 
         If l_blnMovie2 = True Then
             '長さ
-            intFLen = mGetLengthNum("video2")
+            lngLength = mGetLengthNum("video2")
             'Timeバー値設定
             HScrollBar2.Value = mGetPositionNum("video2")
             tsbPlay2.Image = Me.ImageList1.Images("pause")
             '終端までいったら
-            If HScrollBar2.Value = intFLen Then
+            If HScrollBar2.Value = lngLength Then
                 '繰り返しフラグが有効なら…
                 If l_blnMovie2_Rep = True Then
                     mPlay("video2", 0, "")
@@ -1420,15 +1363,15 @@ Public Class frmMovie2
 
     End Sub
 
-    Private Sub frmMovie4_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
+    Private Sub frmMovie2_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
         '※マウス位置はクライアント座標
         l_lngX = e.X
         l_lngY = e.Y
     End Sub
 
     '移動中のフォームタイトルへの座標表示機能など
-    Private Sub frmMain_Move(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Move
-        ' Uses the same title formula as Form1_Load, so the coordinates in the title follow the
+    Private Sub frmMovie2_Move(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Move
+        ' Uses the same title formula as frmMovie2_Load, so the coordinates in the title follow the
         ' window while it moves.
         l_pntScreenPoint = Me.PointToScreen(l_pntClientPoint)
 
