@@ -85,63 +85,55 @@ Partial Public Class frmMovie4
             tsbSetting.Image = ImageList1.Images("tool")
             tsbRepetition1.Image = ImageList1.Images("Repeat_01")
 
-            ' These index-based images replace the named image just set on tsbFileOpen1. The four
-            ' open buttons therefore show images 0 to 3 in list order.
-            tsbFileOpen1.Image = ImageList1.Images(0)
-            tsbFileOpen2.Image = ImageList1.Images(1)
-            tsbFileOpen3.Image = ImageList1.Images(2)
-            tsbFileOpen4.Image = ImageList1.Images(3)
+            ' These images replace the one just set on tsbFileOpen1, so each open button shows its
+            ' own pane's icon.
+            tsbFileOpen1.Image = ImageList1.Images("monitaro1.ico")
+            tsbFileOpen2.Image = ImageList1.Images("monitaro2.ico")
+            tsbFileOpen3.Image = ImageList1.Images("monitaro3.ico")
+            tsbFileOpen4.Image = ImageList1.Images("monitaro4.ico")
 
             'Previous
-            tsbFF1.Image = tsbFF1.Image
             tsbFF2.Image = tsbFF1.Image
             tsbFF3.Image = tsbFF1.Image
             tsbFF4.Image = tsbFF1.Image
             tsbFFAll.Image = tsbFF1.Image
 
             'Rewind10
-            tsbBe1.Image = tsbBe1.Image
             tsbBe2.Image = tsbBe1.Image
             tsbBe3.Image = tsbBe1.Image
             tsbBe4.Image = tsbBe1.Image
             tsbBeAll.Image = tsbBe1.Image
 
             'Forward10
-            tsbAf1.Image = tsbAf1.Image
             tsbAf2.Image = tsbAf1.Image
             tsbAf3.Image = tsbAf1.Image
             tsbAf4.Image = tsbAf1.Image
             tsbAfAll.Image = tsbAf1.Image
 
             'Next
-            tsbREW1.Image = tsbREW1.Image
             tsbREW2.Image = tsbREW1.Image
             tsbREW3.Image = tsbREW1.Image
             tsbREW4.Image = tsbREW1.Image
             tsbREWAll.Image = tsbREW1.Image
 
             'Play
-            tsbPlay1.Image = tsbPlay1.Image
             tsbPlay2.Image = tsbPlay1.Image
             tsbPlay3.Image = tsbPlay1.Image
             tsbPlay4.Image = tsbPlay1.Image
             tsbPlayAll.Image = tsbPlay1.Image
 
             'Pause
-            tsbPause1.Image = tsbPause1.Image
             tsbPause2.Image = tsbPause1.Image
             tsbPause3.Image = tsbPause1.Image
             tsbPause4.Image = tsbPause1.Image
             tsbPauseAll.Image = tsbPause1.Image
 
             'Repetition
-            tsbRepetition1.Image = tsbRepetition1.Image
             tsbRepetition2.Image = tsbRepetition1.Image
             tsbRepetition3.Image = tsbRepetition1.Image
             tsbRepetition4.Image = tsbRepetition1.Image
 
             'Stop
-            tsbStop1.Image = tsbStop1.Image
             tsbStop2.Image = tsbStop1.Image
             tsbStop3.Image = tsbStop1.Image
             tsbStop4.Image = tsbStop1.Image
@@ -157,33 +149,23 @@ Partial Public Class frmMovie4
     ''' </summary>
     Private Sub frmMovie4_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles MyBase.DragDrop
         Dim dropped_files As String() = DirectCast(e.Data.GetData(DataFormats.FileDrop), String())
-        Dim videomoes As String = New [String]("")
         Dim videonum As String
-        Dim lng_y As Long
-        Dim lng_x As Long
         Dim lng_length As Long
-        Dim lng_height As Long
-        Dim lng_width As Long
         Dim tsl_length As ToolStripLabel
         Dim tsl_name As ToolStripLabel
-        Dim HScrollBar As HScrollBar
-        Dim PictureBox As PictureBox
+        Dim hsbCurrent As HScrollBar
+        Dim picCurrent As PictureBox
 
         Try
             Dim pntDrop As Point = Me.PointToClient(New Point(e.X, e.Y))
             l_lngX = pntDrop.X
             l_lngY = pntDrop.Y
             videonum = ""
-            videomoes = ""
-            lng_y = 0
-            lng_x = 0
-            lng_height = 0
-            lng_width = 0
 
             tsl_length = Nothing
             tsl_name = Nothing
-            HScrollBar = Nothing
-            PictureBox = Nothing
+            hsbCurrent = Nothing
+            picCurrent = Nothing
 
             ' These four tests run in order and each one that matches overwrites sender.tag, so
             ' when a point falls in more than one range the last match wins. When none match,
@@ -212,39 +194,31 @@ Partial Public Class frmMovie4
                 Case 1 'PictureBox1
                     videonum = "video1"
                     tsl_length = tslLength1
-                    lng_y = l_lngViewTop
-                    lng_x = 0
-                    HScrollBar = HScrollBar1
+                    hsbCurrent = HScrollBar1
                     l_blnMovie1 = True
                     tsl_name = tslName1
-                    PictureBox = PictureBox1
+                    picCurrent = PictureBox1
                 Case 2 'PictureBox2
                     videonum = "video2"
                     tsl_length = tslLength2
-                    lng_y = l_lngViewTop
-                    lng_x = l_lngViewWidth
-                    HScrollBar = HScrollBar2
+                    hsbCurrent = HScrollBar2
                     l_blnMovie2 = True
                     tsl_name = tslName2
-                    PictureBox = PictureBox2
+                    picCurrent = PictureBox2
                 Case 3 'PictureBox3
                     videonum = "video3"
                     tsl_length = tslLength3
-                    lng_y = l_lngViewTop + l_lngViewHeight
-                    lng_x = 0
-                    HScrollBar = HScrollBar3
+                    hsbCurrent = HScrollBar3
                     l_blnMovie3 = True
                     tsl_name = tslName3
-                    PictureBox = PictureBox3
+                    picCurrent = PictureBox3
                 Case 4 'PictureBox4
                     videonum = "video4"
                     tsl_length = tslLength4
-                    lng_y = l_lngViewTop + l_lngViewHeight
-                    lng_x = l_lngViewWidth
-                    HScrollBar = HScrollBar4
+                    hsbCurrent = HScrollBar4
                     l_blnMovie4 = True
                     tsl_name = tslName4
-                    PictureBox = PictureBox4
+                    picCurrent = PictureBox4
                 Case 5 'All PictureBox
                     l_blnMovie1 = True
                     l_blnMovie2 = True
@@ -252,29 +226,21 @@ Partial Public Class frmMovie4
                     l_blnMovie4 = True
             End Select
             ' Only the first dropped path is used; any further files in the same drop are ignored.
-            Dim files As String = dropped_files(0)
-            Dim fname As String = Path.GetFileName(files)
+            Dim dropped_file As String = dropped_files(0)
+            Dim fname As String = Path.GetFileName(dropped_file)
             If sender.tag = 5 Then
                 ' Tag 5 loads one file into all four aliases, so every pane is stopped and closed
                 ' before any alias is reopened.
                 AllStop()
                 AllClose()
-                MovieFileOpen(files, "video1", PictureBox1)
-                MovieFileOpen(files, "video2", PictureBox2)
-                MovieFileOpen(files, "video3", PictureBox3)
-                MovieFileOpen(files, "video4", PictureBox4)
+                MovieFileOpen(dropped_file, "video1", PictureBox1)
+                MovieFileOpen(dropped_file, "video2", PictureBox2)
+                MovieFileOpen(dropped_file, "video3", PictureBox3)
+                MovieFileOpen(dropped_file, "video4", PictureBox4)
 
-                lng_y = l_lngViewTop
-                lng_x = 0
                 mSendString("put video1 destination  at " & 0 & " " & 0 & " " & l_lngViewWidth & " " & l_lngViewHeight)
-                lng_y = l_lngViewTop
-                lng_x = l_lngViewWidth
                 mSendString("put video2 destination  at " & 0 & " " & 0 & " " & l_lngViewWidth & " " & l_lngViewHeight)
-                lng_y = l_lngViewTop + l_lngViewHeight
-                lng_x = 0
                 mSendString("put video3 destination  at " & 0 & " " & 0 & " " & l_lngViewWidth & " " & l_lngViewHeight)
-                lng_y = l_lngViewTop + l_lngViewHeight
-                lng_x = l_lngViewWidth
                 mSendString("put video4 destination  at " & 0 & " " & 0 & " " & l_lngViewWidth & " " & l_lngViewHeight)
 
                 ' Set the time format before querying the length, so mGetLengthNum returns
@@ -338,7 +304,7 @@ Partial Public Class frmMovie4
                 mStop(videonum)
                 mClose(videonum)
 
-                MovieFileOpen(files, videonum, PictureBox)
+                MovieFileOpen(dropped_file, videonum, picCurrent)
                 ' Each alias draws inside its own PictureBox, so the destination always starts at
                 ' 0 0 and spans one view cell.
                 mSendString("put " & videonum & " destination  at " & 0 & " " & 0 & " " & l_lngViewWidth & " " & l_lngViewHeight)
@@ -347,13 +313,13 @@ Partial Public Class frmMovie4
                 ' Int32.MaxValue milliseconds throws here and ends up in the Catch.
                 lng_length = mGetLengthNum(videonum)
                 tsl_length.Text = TimeConvert(lng_length)
-                HScrollBar.Minimum = 0
-                HScrollBar.Maximum = lng_length 'Counter
+                hsbCurrent.Minimum = 0
+                hsbCurrent.Maximum = lng_length 'Counter
                 ' Same stepping rule as the all-pane branch: one step is 1000 ms only when the
                 ' clip is longer than one second.
                 If lng_length > 1000 Then 'ms以上
-                    HScrollBar.LargeChange = 1000
-                    HScrollBar.SmallChange = 1000
+                    hsbCurrent.LargeChange = 1000
+                    hsbCurrent.SmallChange = 1000
                 End If
                 mSendString("play " & videonum)
                 tsl_name.Text = fname
@@ -381,7 +347,7 @@ Partial Public Class frmMovie4
     ''' <summary>
     ''' Settings are written before playback is stopped and the aliases are closed.
     ''' </summary>
-    Private Sub frmForm1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+    Private Sub frmMovie4_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
 
         My.Settings.lngfrmTop = Me.Top
         My.Settings.lngfrmLeft = Me.Left
@@ -401,7 +367,7 @@ Partial Public Class frmMovie4
     ''' <summary>
     ''' Init runs first so Tags and icons exist before the combo box and saved settings are applied.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmMovie4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             Init()
 
@@ -422,11 +388,11 @@ Partial Public Class frmMovie4
             tscBox5.SelectedIndex = IIf(My.Settings.intViewMode = 99, tscBox5.Items.Count - 1, My.Settings.intViewMode)
 
             Me.Location = New System.Drawing.Point(My.Settings.lngfrmLeft, My.Settings.lngfrmTop)
-            l_lngSeek1 = CType(My.Settings.lngSeek1, Long)
-            l_lngSeek2 = CType(My.Settings.lngSeek2, Long)
-            l_lngSeek3 = CType(My.Settings.lngSeek3, Long)
-            l_lngSeek4 = CType(My.Settings.lngSeek4, Long)
-            l_intViewMode = CType(My.Settings.intViewMode, Integer)
+            l_lngSeek1 = My.Settings.lngSeek1
+            l_lngSeek2 = My.Settings.lngSeek2
+            l_lngSeek3 = My.Settings.lngSeek3
+            l_lngSeek4 = My.Settings.lngSeek4
+            l_intViewMode = My.Settings.intViewMode
 
             ' Computed after Location is restored, so the screen point reflects the restored
             ' window position. l_pntClientPoint is only read here, so unless it is assigned

@@ -2,17 +2,12 @@ Partial Public Class frmMovie4
     Inherits System.Windows.Forms.Form
 
     'ファイルを開く
-    Private Sub tsbFileOpne1_Click(sender As Object, e As EventArgs) Handles tsbFileOpen1.Click, tsbFileOpen2.Click, tsbFileOpen3.Click, tsbFileOpen4.Click, tsbFileOpenAll.Click
+    Private Sub tsbFileOpen1_Click(sender As Object, e As EventArgs) Handles tsbFileOpen1.Click, tsbFileOpen2.Click, tsbFileOpen3.Click, tsbFileOpen4.Click, tsbFileOpenAll.Click
         ' All five open buttons are handled here; the button's Tag picks a pane (1 to 4) or all
         ' panes (5). Any other tag leaves strVideo empty and hsbCurrent Nothing, so the
         ' single-pane branch ends in the Catch.
         Dim strVideo As String
-        Dim strErr As String = New String("")
-        Dim lngViewTop As Long           '動画の表示開始位置
-        Dim lngViewLeft As Long           '動画の表示開始位置
         Dim lngLength As Long           '動画の長さ
-        Dim lngPosition As Long
-        Dim lngStart As Long
         Dim tslLength As System.Windows.Forms.ToolStripLabel
         Dim tslName As System.Windows.Forms.ToolStripLabel
         Dim hsbCurrent As System.Windows.Forms.HScrollBar
@@ -23,11 +18,6 @@ Partial Public Class frmMovie4
         Try
 
             strVideo = ""
-            strErr = ""
-            lngViewTop = 0
-            lngViewLeft = 0
-            lngPosition = 0
-            lngStart = 0
             tslLength = Nothing
             tslName = Nothing
             hsbCurrent = Nothing
@@ -40,8 +30,6 @@ Partial Public Class frmMovie4
                 Case 1
                     strVideo = "video1"
                     tslLength = tslLength1
-                    lngViewTop = l_lngViewTop
-                    lngViewLeft = 0
                     hsbCurrent = HScrollBar1
                     l_blnMovie1 = True
                     tslName = tslName1
@@ -49,8 +37,6 @@ Partial Public Class frmMovie4
                 Case 2
                     strVideo = "video2"
                     tslLength = tslLength2
-                    lngViewTop = l_lngViewTop
-                    lngViewLeft = l_lngViewWidth
                     hsbCurrent = HScrollBar2
                     l_blnMovie2 = True
                     tslName = tslName2
@@ -58,8 +44,6 @@ Partial Public Class frmMovie4
                 Case 3
                     strVideo = "video3"
                     tslLength = tslLength3
-                    lngViewTop = l_lngViewTop + l_lngViewHeight
-                    lngViewLeft = 0
                     hsbCurrent = HScrollBar3
                     l_blnMovie3 = True
                     tslName = tslName3
@@ -67,8 +51,6 @@ Partial Public Class frmMovie4
                 Case 4
                     strVideo = "video4"
                     tslLength = tslLength4
-                    lngViewTop = l_lngViewTop + l_lngViewHeight
-                    lngViewLeft = l_lngViewWidth
                     hsbCurrent = HScrollBar4
                     l_blnMovie4 = True
                     tslName = tslName4
@@ -100,20 +82,12 @@ Partial Public Class frmMovie4
                     MovieFileOpen(strFilename, "video3", PictureBox3)
                     MovieFileOpen(strFilename, "video4", PictureBox4)
 
-                    lngViewTop = l_lngViewTop
-                    lngViewLeft = 0
                     ' The destination is relative to the picture box the alias draws into, so the
                     ' origin is 0 0 for every pane; only width and height come from the chosen
                     ' size.
                     mSendString("put video1 destination  at 0 0 " & l_lngViewWidth & " " & l_lngViewHeight)
-                    lngViewTop = l_lngViewTop
-                    lngViewLeft = l_lngViewWidth
                     mSendString("put video2 destination  at 0 0 " & l_lngViewWidth & " " & l_lngViewHeight)
-                    lngViewTop = l_lngViewTop + l_lngViewHeight
-                    lngViewLeft = 0
                     mSendString("put video3 destination  at 0 0 " & l_lngViewWidth & " " & l_lngViewHeight)
-                    lngViewTop = l_lngViewTop + l_lngViewHeight
-                    lngViewLeft = l_lngViewWidth
                     mSendString("put video4 destination  at 0 0 " & l_lngViewWidth & " " & l_lngViewHeight)
 
 
@@ -235,10 +209,8 @@ Partial Public Class frmMovie4
 
         ' The alias is attached to the form's own window rather than a picture box, so the
         ' absolute offsets set in ResizeEvents2 place each video inside the form.
-        Dim strCaption As String = New String(vbNullChar, 255)
         Dim strErr As String
 
-        strCaption = ""
         strErr = ""
 
         Try
@@ -263,7 +235,6 @@ Partial Public Class frmMovie4
 
         ' The alias is attached to the picture box's window. Reading Handle makes the native
         ' window exist, and its decimal text is the form the MCI window command takes.
-        Dim strCaption As String = New String(vbNullChar, 255)
         Dim strErr As String
 
         strErr = ""
@@ -486,11 +457,9 @@ Partial Public Class frmMovie4
     'Video close
     Private Sub AllClose()
 
-        Dim strErr As String = New String("")
 
         Try
 
-            strErr = ""
 
             ' An exception from any mClose skips the closes after it.
             basMCIplay.mClose("video1")
@@ -511,11 +480,9 @@ Partial Public Class frmMovie4
     'Video stop
     Private Sub AllStop()
 
-        Dim strErr As String = New String("")
 
         Try
 
-            strErr = ""
 
             'ビデオの停止
             basMCIplay.mStop("video1")
@@ -535,11 +502,9 @@ Partial Public Class frmMovie4
     'AllPause
     Private Sub AllPause()
 
-        Dim strErr As String = New String("")
 
         Try
 
-            strErr = ""
 
             'ビデオの一時停止
             basMCIplay.mPause("video1")

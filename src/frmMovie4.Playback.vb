@@ -170,19 +170,14 @@ Partial Public Class frmMovie4
         Try
             ' A stepped pane is marked as not playing, so it stays paused after the seek. The
             ' timer only keeps running if another pane is still playing.
-            Dim l_SeekTime As Long
             Select Case sender.tag
                 Case 1
-                    l_SeekTime = l_lngSeek1
                     l_blnMovie1 = False
                 Case 2
-                    l_SeekTime = l_lngSeek2
                     l_blnMovie2 = False
                 Case 3
-                    l_SeekTime = l_lngSeek3
                     l_blnMovie3 = False
                 Case 4
-                    l_SeekTime = l_lngSeek4
                     l_blnMovie4 = False
                 Case 5
                     l_blnMovie1 = False
@@ -199,19 +194,14 @@ Partial Public Class frmMovie4
 
     Private Sub tsbAf1_Click(sender As System.Object, e As System.EventArgs) Handles tsbAf1.Click, tsbAf2.Click, tsbAf3.Click, tsbAf4.Click, tsbAfAll.Click
         Try
-            Dim l_SeekTime As Long
             Select Case sender.tag
                 Case 1
-                    l_SeekTime = l_lngSeek1
                     l_blnMovie1 = False
                 Case 2
-                    l_SeekTime = l_lngSeek2
                     l_blnMovie2 = False
                 Case 3
-                    l_SeekTime = l_lngSeek3
                     l_blnMovie3 = False
                 Case 4
-                    l_SeekTime = l_lngSeek4
                     l_blnMovie4 = False
                 Case 5
                     l_blnMovie1 = False
@@ -503,7 +493,7 @@ Partial Public Class frmMovie4
         l_lngY = e.Y
     End Sub
 
-    Private Sub frmMain_Move(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Move
+    Private Sub frmMovie4_Move(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Move
         ' Keeps the screen position of the stored client point current as the form moves.
         l_pntScreenPoint = Me.PointToScreen(l_pntClientPoint)
     End Sub
